@@ -1,0 +1,52 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel780 As Panel
+    Friend WithEvents Panel721 As Panel
+    Friend WithEvents Panel722 As Panel
+    Friend WithEvents Panel723 As Panel
+    Friend WithEvents Panel724 As Panel
+    Friend WithEvents Panel725 As Panel
+    Friend WithEvents Panel726 As Panel
+    Friend WithEvents Panel727 As Panel
+    Friend WithEvents Panel728 As Panel
+    Friend WithEvents Panel729 As Panel
+    Friend WithEvents Panel730 As Panel
+    Friend WithEvents Panel731 As Panel
+    Friend WithEvents Panel732 As Panel
+    Friend WithEvents Panel733 As Panel
+    Friend WithEvents Panel734 As Panel
+    Friend WithEvents Panel735 As Panel
+    Friend WithEvents Panel736 As Panel
+    Friend WithEvents Panel737 As Panel
+    Friend WithEvents Panel738 As Panel
+    Friend WithEvents Panel739 As Panel
+    Friend WithEvents Panel740 As Panel
+    Friend WithEvents Panel741 As Panel
+    Friend WithEvents Panel742 As Panel
+    Friend WithEvents Panel743 As Panel
+    Friend WithEvents Panel744 As Panel
+    Friend WithEvents Panel745 As Panel
+    Friend WithEvents Panel746 As Panel
+    Friend WithEvents Panel747 As Panel
+    Friend WithEvents Panel748 As Panel
+    Friend WithEvents Panel749 As Panel
+    Friend WithEvents Panel750 As Panel
+    Friend WithEvents Panel691 As Panel
+    Friend WithEvents Panel692 As Panel
+    Friend WithEvents Panel693 As Panel
+    Friend WithEvents Panel694 As Panel
+    Friend WithEvents Panel695 As Panel
+    Friend WithEvents Panel696 As Panel
+    Friend WithEvents Panel697 As Panel
+    Friend WithEvents Panel698 As Panel
+    Friend WithEvents Panel699 As Panel
+    Friend WithEvents Panel700 As Panel
+    Friend WithEvents Panel701 As Panel
+    Friend WithEvents Panel702 As Panel
+    Friend WithEvents Panel703 As Panel
+    Friend WithEvents Panel704 As Panel
+    Friend WithEvents Panel705 As Panel
+    Friend WithEvents Panel706 As Panel
+    Friend WithEvents Panel707 As Panel
+End Class

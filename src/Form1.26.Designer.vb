@@ -1,0 +1,52 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel708 As System.Windows.Forms.Panel
+    Friend WithEvents Panel709 As System.Windows.Forms.Panel
+    Friend WithEvents Panel710 As System.Windows.Forms.Panel
+    Friend WithEvents Panel711 As System.Windows.Forms.Panel
+    Friend WithEvents Panel712 As System.Windows.Forms.Panel
+    Friend WithEvents Panel713 As System.Windows.Forms.Panel
+    Friend WithEvents Panel714 As System.Windows.Forms.Panel
+    Friend WithEvents Panel715 As System.Windows.Forms.Panel
+    Friend WithEvents Panel716 As System.Windows.Forms.Panel
+    Friend WithEvents Panel717 As System.Windows.Forms.Panel
+    Friend WithEvents Panel718 As System.Windows.Forms.Panel
+    Friend WithEvents Panel719 As System.Windows.Forms.Panel
+    Friend WithEvents Panel720 As System.Windows.Forms.Panel
+    Friend WithEvents Panel661 As System.Windows.Forms.Panel
+    Friend WithEvents Panel662 As System.Windows.Forms.Panel
+    Friend WithEvents Panel663 As System.Windows.Forms.Panel
+    Friend WithEvents Panel664 As System.Windows.Forms.Panel
+    Friend WithEvents Panel665 As System.Windows.Forms.Panel
+    Friend WithEvents Panel666 As System.Windows.Forms.Panel
+    Friend WithEvents Panel667 As System.Windows.Forms.Panel
+    Friend WithEvents Panel668 As System.Windows.Forms.Panel
+    Friend WithEvents Panel669 As System.Windows.Forms.Panel
+    Friend WithEvents Panel670 As System.Windows.Forms.Panel
+    Friend WithEvents Panel671 As System.Windows.Forms.Panel
+    Friend WithEvents Panel672 As System.Windows.Forms.Panel
+    Friend WithEvents Panel673 As System.Windows.Forms.Panel
+    Friend WithEvents Panel674 As System.Windows.Forms.Panel
+    Friend WithEvents Panel675 As System.Windows.Forms.Panel
+    Friend WithEvents Panel676 As System.Windows.Forms.Panel
+    Friend WithEvents Panel677 As System.Windows.Forms.Panel
+    Friend WithEvents Panel678 As System.Windows.Forms.Panel
+    Friend WithEvents Panel679 As System.Windows.Forms.Panel
+    Friend WithEvents Panel680 As System.Windows.Forms.Panel
+    Friend WithEvents Panel681 As System.Windows.Forms.Panel
+    Friend WithEvents Panel682 As System.Windows.Forms.Panel
+    Friend WithEvents Panel683 As System.Windows.Forms.Panel
+    Friend WithEvents Panel684 As System.Windows.Forms.Panel
+    Friend WithEvents Panel685 As System.Windows.Forms.Panel
+    Friend WithEvents Panel686 As System.Windows.Forms.Panel
+    Friend WithEvents Panel687 As System.Windows.Forms.Panel
+    Friend WithEvents Panel688 As System.Windows.Forms.Panel
+    Friend WithEvents Panel689 As System.Windows.Forms.Panel
+    Friend WithEvents Panel690 As System.Windows.Forms.Panel
+    Friend WithEvents Panel631 As System.Windows.Forms.Panel
+    Friend WithEvents Panel632 As System.Windows.Forms.Panel
+    Friend WithEvents Panel633 As System.Windows.Forms.Panel
+    Friend WithEvents Panel634 As System.Windows.Forms.Panel
+    Friend WithEvents Panel635 As System.Windows.Forms.Panel
+End Class

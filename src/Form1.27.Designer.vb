@@ -1,0 +1,52 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel636 As System.Windows.Forms.Panel
+    Friend WithEvents Panel637 As System.Windows.Forms.Panel
+    Friend WithEvents Panel638 As System.Windows.Forms.Panel
+    Friend WithEvents Panel639 As System.Windows.Forms.Panel
+    Friend WithEvents Panel640 As System.Windows.Forms.Panel
+    Friend WithEvents Panel641 As System.Windows.Forms.Panel
+    Friend WithEvents Panel642 As System.Windows.Forms.Panel
+    Friend WithEvents Panel643 As System.Windows.Forms.Panel
+    Friend WithEvents Panel644 As System.Windows.Forms.Panel
+    Friend WithEvents Panel645 As System.Windows.Forms.Panel
+    Friend WithEvents Panel646 As System.Windows.Forms.Panel
+    Friend WithEvents Panel647 As System.Windows.Forms.Panel
+    Friend WithEvents Panel648 As System.Windows.Forms.Panel
+    Friend WithEvents Panel649 As System.Windows.Forms.Panel
+    Friend WithEvents Panel650 As System.Windows.Forms.Panel
+    Friend WithEvents Panel651 As System.Windows.Forms.Panel
+    Friend WithEvents Panel652 As System.Windows.Forms.Panel
+    Friend WithEvents Panel653 As System.Windows.Forms.Panel
+    Friend WithEvents Panel654 As System.Windows.Forms.Panel
+    Friend WithEvents Panel655 As System.Windows.Forms.Panel
+    Friend WithEvents Panel656 As System.Windows.Forms.Panel
+    Friend WithEvents Panel657 As System.Windows.Forms.Panel
+    Friend WithEvents Panel658 As System.Windows.Forms.Panel
+    Friend WithEvents Panel659 As System.Windows.Forms.Panel
+    Friend WithEvents Panel660 As System.Windows.Forms.Panel
+    Friend WithEvents Panel601 As System.Windows.Forms.Panel
+    Friend WithEvents Panel602 As System.Windows.Forms.Panel
+    Friend WithEvents Panel603 As System.Windows.Forms.Panel
+    Friend WithEvents Panel604 As System.Windows.Forms.Panel
+    Friend WithEvents Panel605 As System.Windows.Forms.Panel
+    Friend WithEvents Panel606 As System.Windows.Forms.Panel
+    Friend WithEvents Panel607 As System.Windows.Forms.Panel
+    Friend WithEvents Panel608 As System.Windows.Forms.Panel
+    Friend WithEvents Panel609 As System.Windows.Forms.Panel
+    Friend WithEvents Panel610 As System.Windows.Forms.Panel
+    Friend WithEvents Panel611 As System.Windows.Forms.Panel
+    Friend WithEvents Panel612 As System.Windows.Forms.Panel
+    Friend WithEvents Panel613 As System.Windows.Forms.Panel
+    Friend WithEvents Panel614 As System.Windows.Forms.Panel
+    Friend WithEvents Panel615 As System.Windows.Forms.Panel
+    Friend WithEvents Panel616 As System.Windows.Forms.Panel
+    Friend WithEvents Panel617 As System.Windows.Forms.Panel
+    Friend WithEvents Panel618 As System.Windows.Forms.Panel
+    Friend WithEvents Panel619 As System.Windows.Forms.Panel
+    Friend WithEvents Panel620 As System.Windows.Forms.Panel
+    Friend WithEvents Panel621 As System.Windows.Forms.Panel
+    Friend WithEvents Panel622 As System.Windows.Forms.Panel
+    Friend WithEvents Panel623 As System.Windows.Forms.Panel
+End Class

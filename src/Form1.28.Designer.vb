@@ -1,0 +1,52 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel624 As System.Windows.Forms.Panel
+    Friend WithEvents Panel625 As System.Windows.Forms.Panel
+    Friend WithEvents Panel626 As System.Windows.Forms.Panel
+    Friend WithEvents Panel627 As System.Windows.Forms.Panel
+    Friend WithEvents Panel628 As System.Windows.Forms.Panel
+    Friend WithEvents Panel629 As System.Windows.Forms.Panel
+    Friend WithEvents Panel630 As System.Windows.Forms.Panel
+    Friend WithEvents Panel571 As System.Windows.Forms.Panel
+    Friend WithEvents Panel572 As System.Windows.Forms.Panel
+    Friend WithEvents Panel573 As System.Windows.Forms.Panel
+    Friend WithEvents Panel574 As System.Windows.Forms.Panel
+    Friend WithEvents Panel575 As System.Windows.Forms.Panel
+    Friend WithEvents Panel576 As System.Windows.Forms.Panel
+    Friend WithEvents Panel577 As System.Windows.Forms.Panel
+    Friend WithEvents Panel578 As System.Windows.Forms.Panel
+    Friend WithEvents Panel579 As System.Windows.Forms.Panel
+    Friend WithEvents Panel580 As System.Windows.Forms.Panel
+    Friend WithEvents Panel581 As System.Windows.Forms.Panel
+    Friend WithEvents Panel582 As System.Windows.Forms.Panel
+    Friend WithEvents Panel583 As System.Windows.Forms.Panel
+    Friend WithEvents Panel584 As System.Windows.Forms.Panel
+    Friend WithEvents Panel585 As System.Windows.Forms.Panel
+    Friend WithEvents Panel586 As System.Windows.Forms.Panel
+    Friend WithEvents Panel587 As System.Windows.Forms.Panel
+    Friend WithEvents Panel588 As System.Windows.Forms.Panel
+    Friend WithEvents Panel589 As System.Windows.Forms.Panel
+    Friend WithEvents Panel590 As System.Windows.Forms.Panel
+    Friend WithEvents Panel591 As System.Windows.Forms.Panel
+    Friend WithEvents Panel592 As System.Windows.Forms.Panel
+    Friend WithEvents Panel593 As System.Windows.Forms.Panel
+    Friend WithEvents Panel594 As System.Windows.Forms.Panel
+    Friend WithEvents Panel595 As System.Windows.Forms.Panel
+    Friend WithEvents Panel596 As System.Windows.Forms.Panel
+    Friend WithEvents Panel597 As System.Windows.Forms.Panel
+    Friend WithEvents Panel598 As System.Windows.Forms.Panel
+    Friend WithEvents Panel599 As System.Windows.Forms.Panel
+    Friend WithEvents Panel600 As System.Windows.Forms.Panel
+    Friend WithEvents Panel541 As System.Windows.Forms.Panel
+    Friend WithEvents Panel542 As System.Windows.Forms.Panel
+    Friend WithEvents Panel543 As System.Windows.Forms.Panel
+    Friend WithEvents Panel544 As System.Windows.Forms.Panel
+    Friend WithEvents Panel545 As System.Windows.Forms.Panel
+    Friend WithEvents Panel546 As System.Windows.Forms.Panel
+    Friend WithEvents Panel547 As System.Windows.Forms.Panel
+    Friend WithEvents Panel548 As System.Windows.Forms.Panel
+    Friend WithEvents Panel549 As System.Windows.Forms.Panel
+    Friend WithEvents Panel550 As System.Windows.Forms.Panel
+    Friend WithEvents Panel551 As System.Windows.Forms.Panel
+End Class

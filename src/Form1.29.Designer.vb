@@ -1,0 +1,52 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel429 As Panel
+    Friend WithEvents Panel460 As Panel
+    Friend WithEvents Panel430 As Panel
+    Friend WithEvents Panel461 As Panel
+    Friend WithEvents Panel431 As Panel
+    Friend WithEvents Panel462 As Panel
+    Friend WithEvents Panel432 As Panel
+    Friend WithEvents Panel463 As Panel
+    Friend WithEvents Panel433 As Panel
+    Friend WithEvents Panel464 As Panel
+    Friend WithEvents Panel434 As Panel
+    Friend WithEvents Panel465 As Panel
+    Friend WithEvents Panel435 As Panel
+    Friend WithEvents Panel466 As Panel
+    Friend WithEvents Panel436 As Panel
+    Friend WithEvents Panel467 As Panel
+    Friend WithEvents Panel437 As Panel
+    Friend WithEvents Panel468 As Panel
+    Friend WithEvents Panel438 As Panel
+    Friend WithEvents Panel469 As Panel
+    Friend WithEvents Panel439 As Panel
+    Friend WithEvents Panel470 As Panel
+    Friend WithEvents Panel440 As Panel
+    Friend WithEvents Panel471 As Panel
+    Friend WithEvents Panel441 As Panel
+    Friend WithEvents Panel472 As Panel
+    Friend WithEvents Panel442 As Panel
+    Friend WithEvents Panel473 As Panel
+    Friend WithEvents Panel443 As Panel
+    Friend WithEvents Panel474 As Panel
+    Friend WithEvents Panel444 As Panel
+    Friend WithEvents Panel475 As Panel
+    Friend WithEvents Panel445 As Panel
+    Friend WithEvents Panel476 As Panel
+    Friend WithEvents Panel446 As Panel
+    Friend WithEvents Panel477 As Panel
+    Friend WithEvents Panel447 As Panel
+    Friend WithEvents Panel478 As Panel
+    Friend WithEvents Panel448 As Panel
+    Friend WithEvents Panel479 As Panel
+    Friend WithEvents Panel449 As Panel
+    Friend WithEvents Panel480 As Panel
+    Friend WithEvents Panel450 As Panel
+    Friend WithEvents Panel401 As Panel
+    Friend WithEvents Panel402 As Panel
+    Friend WithEvents Panel403 As Panel
+    Friend WithEvents Panel404 As Panel
+    Friend WithEvents Panel405 As Panel
+End Class

@@ -1,0 +1,52 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel934 As System.Windows.Forms.Panel
+    Friend WithEvents Panel935 As System.Windows.Forms.Panel
+    Friend WithEvents Panel936 As System.Windows.Forms.Panel
+    Friend WithEvents Panel937 As System.Windows.Forms.Panel
+    Friend WithEvents Panel938 As System.Windows.Forms.Panel
+    Friend WithEvents Panel939 As System.Windows.Forms.Panel
+    Friend WithEvents Panel940 As System.Windows.Forms.Panel
+    Friend WithEvents Panel941 As System.Windows.Forms.Panel
+    Friend WithEvents Panel942 As System.Windows.Forms.Panel
+    Friend WithEvents Panel943 As System.Windows.Forms.Panel
+    Friend WithEvents Panel944 As System.Windows.Forms.Panel
+    Friend WithEvents Panel945 As System.Windows.Forms.Panel
+    Friend WithEvents Panel946 As System.Windows.Forms.Panel
+    Friend WithEvents Panel947 As System.Windows.Forms.Panel
+    Friend WithEvents Panel948 As System.Windows.Forms.Panel
+    Friend WithEvents Panel949 As System.Windows.Forms.Panel
+    Friend WithEvents Panel950 As System.Windows.Forms.Panel
+    Friend WithEvents Panel951 As System.Windows.Forms.Panel
+    Friend WithEvents Panel952 As System.Windows.Forms.Panel
+    Friend WithEvents Panel953 As System.Windows.Forms.Panel
+    Friend WithEvents Panel954 As System.Windows.Forms.Panel
+    Friend WithEvents Panel955 As System.Windows.Forms.Panel
+    Friend WithEvents Panel956 As System.Windows.Forms.Panel
+    Friend WithEvents Panel957 As System.Windows.Forms.Panel
+    Friend WithEvents Panel958 As System.Windows.Forms.Panel
+    Friend WithEvents Panel959 As System.Windows.Forms.Panel
+    Friend WithEvents Panel960 As System.Windows.Forms.Panel
+    Friend WithEvents Panel961 As System.Windows.Forms.Panel
+    Friend WithEvents Panel962 As System.Windows.Forms.Panel
+    Friend WithEvents Panel963 As System.Windows.Forms.Panel
+    Friend WithEvents Panel964 As System.Windows.Forms.Panel
+    Friend WithEvents Panel965 As System.Windows.Forms.Panel
+    Friend WithEvents Panel966 As System.Windows.Forms.Panel
+    Friend WithEvents Panel967 As System.Windows.Forms.Panel
+    Friend WithEvents Panel968 As System.Windows.Forms.Panel
+    Friend WithEvents Panel969 As System.Windows.Forms.Panel
+    Friend WithEvents Panel970 As System.Windows.Forms.Panel
+    Friend WithEvents Panel971 As System.Windows.Forms.Panel
+    Friend WithEvents Panel972 As System.Windows.Forms.Panel
+    Friend WithEvents Panel973 As System.Windows.Forms.Panel
+    Friend WithEvents Panel974 As System.Windows.Forms.Panel
+    Friend WithEvents Panel975 As System.Windows.Forms.Panel
+    Friend WithEvents Panel976 As System.Windows.Forms.Panel
+    Friend WithEvents Panel977 As System.Windows.Forms.Panel
+    Friend WithEvents Panel978 As System.Windows.Forms.Panel
+    Friend WithEvents Panel979 As System.Windows.Forms.Panel
+    Friend WithEvents Panel980 As System.Windows.Forms.Panel
+    Friend WithEvents Panel981 As System.Windows.Forms.Panel
+End Class

@@ -1,0 +1,51 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel982 As Panel
+    Friend WithEvents Panel983 As Panel
+    Friend WithEvents Panel984 As Panel
+    Friend WithEvents Panel985 As Panel
+    Friend WithEvents Panel986 As Panel
+    Friend WithEvents Panel987 As Panel
+    Friend WithEvents Panel988 As Panel
+    Friend WithEvents Panel989 As Panel
+    Friend WithEvents Panel990 As Panel
+    Friend WithEvents Panel991 As Panel
+    Friend WithEvents Panel992 As Panel
+    Friend WithEvents Panel993 As Panel
+    Friend WithEvents Panel994 As Panel
+    Friend WithEvents Panel995 As Panel
+    Friend WithEvents Panel996 As Panel
+    Friend WithEvents Panel997 As Panel
+    Friend WithEvents Panel998 As Panel
+    Friend WithEvents Panel999 As Panel
+    Friend WithEvents Panel1000 As Panel
+    Friend WithEvents Panel1001 As Panel
+    Friend WithEvents Panel1002 As Panel
+    Friend WithEvents Panel1003 As Panel
+    Friend WithEvents Panel1004 As Panel
+    Friend WithEvents Panel1005 As Panel
+    Friend WithEvents Panel1006 As Panel
+    Friend WithEvents Panel1007 As Panel
+    Friend WithEvents Panel1008 As Panel
+    Friend WithEvents Panel1009 As Panel
+    Friend WithEvents Panel1010 As Panel
+    Friend WithEvents Panel1011 As Panel
+    Friend WithEvents Panel1012 As Panel
+    Friend WithEvents Panel1013 As Panel
+    Friend WithEvents Panel1014 As Panel
+    Friend WithEvents Panel1015 As Panel
+    Friend WithEvents Panel1016 As Panel
+    Friend WithEvents Panel1017 As Panel
+    Friend WithEvents Panel1018 As Panel
+    Friend WithEvents Panel1019 As Panel
+    Friend WithEvents Panel1020 As Panel
+    Friend WithEvents Panel1021 As Panel
+    Friend WithEvents Panel1022 As Panel
+    Friend WithEvents Panel1023 As Panel
+    Friend WithEvents Panel1024 As Panel
+    Friend WithEvents Panel1025 As Panel
+    Friend WithEvents Panel1026 As Panel
+    Friend WithEvents Panel1027 As Panel
+    Friend WithEvents Panel1028 As Panel
+End Class

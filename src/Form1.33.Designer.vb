@@ -1,0 +1,50 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel1029 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1030 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1031 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1032 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1033 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1034 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1035 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1036 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1037 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1038 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1039 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1040 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1041 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1042 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1043 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1044 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1045 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1046 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1047 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1048 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1049 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1050 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1051 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1052 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1053 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1054 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1055 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1056 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1057 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1058 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1059 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1060 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1061 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1062 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1063 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1064 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1065 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1066 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1067 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1068 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1069 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1070 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1071 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1072 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1073 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1074 As System.Windows.Forms.Panel
+End Class

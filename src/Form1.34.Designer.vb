@@ -1,0 +1,50 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel1075 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1076 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1077 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1078 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1079 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1080 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1081 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1082 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1083 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1084 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1085 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1086 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1087 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1088 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1089 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1090 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1091 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1092 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1093 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1094 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1095 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1096 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1097 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1098 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1099 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1100 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1101 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1102 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1103 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1104 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1105 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1106 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1107 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1108 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1109 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1110 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1111 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1112 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1113 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1114 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1115 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1116 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1117 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1118 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1119 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1120 As System.Windows.Forms.Panel
+End Class

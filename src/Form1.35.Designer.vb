@@ -1,0 +1,50 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel1121 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1122 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1123 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1124 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1125 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1126 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1127 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1128 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1129 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1130 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1131 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1132 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1133 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1134 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1135 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1136 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1137 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1138 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1139 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1140 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1141 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1142 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1143 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1144 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1145 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1146 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1147 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1148 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1149 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1150 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1151 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1152 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1153 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1154 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1155 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1156 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1157 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1158 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1159 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1160 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1161 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1162 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1163 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1164 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1165 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1166 As System.Windows.Forms.Panel
+End Class

@@ -1,0 +1,51 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel1259 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1260 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1261 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1262 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1263 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1264 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1265 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1266 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1267 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1268 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1269 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1270 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1271 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1272 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1273 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1274 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1275 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1276 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1277 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1278 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1279 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1280 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1281 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1282 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1283 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1284 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1285 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1286 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1287 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1288 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1289 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1290 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1291 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1292 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1293 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1294 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1295 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1296 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1297 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1298 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1299 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1300 As System.Windows.Forms.Panel
+    Friend WithEvents GridPanel400 As System.Windows.Forms.Panel
+    Friend WithEvents Panel381 As System.Windows.Forms.Panel
+    Friend WithEvents Panel382 As System.Windows.Forms.Panel
+    Friend WithEvents Panel383 As System.Windows.Forms.Panel
+    Friend WithEvents Panel384 As System.Windows.Forms.Panel
+End Class

@@ -1,0 +1,52 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel385 As Panel
+    Friend WithEvents Panel386 As Panel
+    Friend WithEvents Panel387 As Panel
+    Friend WithEvents Panel388 As Panel
+    Friend WithEvents Panel389 As Panel
+    Friend WithEvents Panel390 As Panel
+    Friend WithEvents Panel391 As Panel
+    Friend WithEvents Panel392 As Panel
+    Friend WithEvents Panel393 As Panel
+    Friend WithEvents Panel394 As Panel
+    Friend WithEvents Panel395 As Panel
+    Friend WithEvents Panel396 As Panel
+    Friend WithEvents Panel397 As Panel
+    Friend WithEvents Panel398 As Panel
+    Friend WithEvents Panel399 As Panel
+    Friend WithEvents Panel400 As Panel
+    Friend WithEvents Panel361 As Panel
+    Friend WithEvents Panel362 As Panel
+    Friend WithEvents Panel363 As Panel
+    Friend WithEvents Panel364 As Panel
+    Friend WithEvents Panel365 As Panel
+    Friend WithEvents Panel366 As Panel
+    Friend WithEvents Panel367 As Panel
+    Friend WithEvents Panel368 As Panel
+    Friend WithEvents Panel369 As Panel
+    Friend WithEvents Panel370 As Panel
+    Friend WithEvents Panel371 As Panel
+    Friend WithEvents Panel372 As Panel
+    Friend WithEvents Panel373 As Panel
+    Friend WithEvents Panel374 As Panel
+    Friend WithEvents Panel375 As Panel
+    Friend WithEvents Panel376 As Panel
+    Friend WithEvents Panel377 As Panel
+    Friend WithEvents Panel378 As Panel
+    Friend WithEvents Panel379 As Panel
+    Friend WithEvents Panel380 As Panel
+    Friend WithEvents Panel341 As Panel
+    Friend WithEvents Panel342 As Panel
+    Friend WithEvents Panel343 As Panel
+    Friend WithEvents Panel344 As Panel
+    Friend WithEvents Panel345 As Panel
+    Friend WithEvents Panel346 As Panel
+    Friend WithEvents Panel347 As Panel
+    Friend WithEvents Panel348 As Panel
+    Friend WithEvents Panel349 As Panel
+    Friend WithEvents Panel350 As Panel
+    Friend WithEvents Panel351 As Panel
+    Friend WithEvents Panel352 As Panel
+End Class

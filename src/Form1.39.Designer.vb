@@ -1,0 +1,52 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel281 As System.Windows.Forms.Panel
+    Friend WithEvents Panel282 As System.Windows.Forms.Panel
+    Friend WithEvents Panel283 As System.Windows.Forms.Panel
+    Friend WithEvents Panel284 As System.Windows.Forms.Panel
+    Friend WithEvents Panel285 As System.Windows.Forms.Panel
+    Friend WithEvents Panel286 As System.Windows.Forms.Panel
+    Friend WithEvents Panel287 As System.Windows.Forms.Panel
+    Friend WithEvents Panel288 As System.Windows.Forms.Panel
+    Friend WithEvents Panel289 As System.Windows.Forms.Panel
+    Friend WithEvents Panel290 As System.Windows.Forms.Panel
+    Friend WithEvents Panel291 As System.Windows.Forms.Panel
+    Friend WithEvents Panel292 As System.Windows.Forms.Panel
+    Friend WithEvents Panel293 As System.Windows.Forms.Panel
+    Friend WithEvents Panel294 As System.Windows.Forms.Panel
+    Friend WithEvents Panel295 As System.Windows.Forms.Panel
+    Friend WithEvents Panel296 As System.Windows.Forms.Panel
+    Friend WithEvents Panel297 As System.Windows.Forms.Panel
+    Friend WithEvents Panel298 As System.Windows.Forms.Panel
+    Friend WithEvents Panel299 As System.Windows.Forms.Panel
+    Friend WithEvents Panel300 As System.Windows.Forms.Panel
+    Friend WithEvents Panel261 As System.Windows.Forms.Panel
+    Friend WithEvents Panel262 As System.Windows.Forms.Panel
+    Friend WithEvents Panel263 As System.Windows.Forms.Panel
+    Friend WithEvents Panel264 As System.Windows.Forms.Panel
+    Friend WithEvents Panel265 As System.Windows.Forms.Panel
+    Friend WithEvents Panel266 As System.Windows.Forms.Panel
+    Friend WithEvents Panel267 As System.Windows.Forms.Panel
+    Friend WithEvents Panel268 As System.Windows.Forms.Panel
+    Friend WithEvents Panel269 As System.Windows.Forms.Panel
+    Friend WithEvents Panel270 As System.Windows.Forms.Panel
+    Friend WithEvents Panel271 As System.Windows.Forms.Panel
+    Friend WithEvents Panel272 As System.Windows.Forms.Panel
+    Friend WithEvents Panel273 As System.Windows.Forms.Panel
+    Friend WithEvents Panel274 As System.Windows.Forms.Panel
+    Friend WithEvents Panel275 As System.Windows.Forms.Panel
+    Friend WithEvents Panel276 As System.Windows.Forms.Panel
+    Friend WithEvents Panel277 As System.Windows.Forms.Panel
+    Friend WithEvents Panel278 As System.Windows.Forms.Panel
+    Friend WithEvents Panel279 As System.Windows.Forms.Panel
+    Friend WithEvents Panel280 As System.Windows.Forms.Panel
+    Friend WithEvents Panel241 As System.Windows.Forms.Panel
+    Friend WithEvents Panel221 As System.Windows.Forms.Panel
+    Friend WithEvents Panel242 As System.Windows.Forms.Panel
+    Friend WithEvents Panel222 As System.Windows.Forms.Panel
+    Friend WithEvents Panel243 As System.Windows.Forms.Panel
+    Friend WithEvents Panel223 As System.Windows.Forms.Panel
+    Friend WithEvents Panel244 As System.Windows.Forms.Panel
+    Friend WithEvents Panel224 As System.Windows.Forms.Panel
+End Class

@@ -1,0 +1,52 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel245 As System.Windows.Forms.Panel
+    Friend WithEvents Panel225 As System.Windows.Forms.Panel
+    Friend WithEvents Panel246 As System.Windows.Forms.Panel
+    Friend WithEvents Panel226 As System.Windows.Forms.Panel
+    Friend WithEvents Panel247 As System.Windows.Forms.Panel
+    Friend WithEvents Panel227 As System.Windows.Forms.Panel
+    Friend WithEvents Panel248 As System.Windows.Forms.Panel
+    Friend WithEvents Panel228 As System.Windows.Forms.Panel
+    Friend WithEvents Panel249 As System.Windows.Forms.Panel
+    Friend WithEvents Panel229 As System.Windows.Forms.Panel
+    Friend WithEvents Panel250 As System.Windows.Forms.Panel
+    Friend WithEvents Panel230 As System.Windows.Forms.Panel
+    Friend WithEvents Panel251 As System.Windows.Forms.Panel
+    Friend WithEvents Panel231 As System.Windows.Forms.Panel
+    Friend WithEvents Panel252 As System.Windows.Forms.Panel
+    Friend WithEvents Panel232 As System.Windows.Forms.Panel
+    Friend WithEvents Panel253 As System.Windows.Forms.Panel
+    Friend WithEvents Panel233 As System.Windows.Forms.Panel
+    Friend WithEvents Panel254 As System.Windows.Forms.Panel
+    Friend WithEvents Panel234 As System.Windows.Forms.Panel
+    Friend WithEvents Panel255 As System.Windows.Forms.Panel
+    Friend WithEvents Panel235 As System.Windows.Forms.Panel
+    Friend WithEvents Panel256 As System.Windows.Forms.Panel
+    Friend WithEvents Panel236 As System.Windows.Forms.Panel
+    Friend WithEvents Panel257 As System.Windows.Forms.Panel
+    Friend WithEvents Panel237 As System.Windows.Forms.Panel
+    Friend WithEvents Panel258 As System.Windows.Forms.Panel
+    Friend WithEvents Panel238 As System.Windows.Forms.Panel
+    Friend WithEvents Panel259 As System.Windows.Forms.Panel
+    Friend WithEvents Panel260 As System.Windows.Forms.Panel
+    Friend WithEvents Panel239 As System.Windows.Forms.Panel
+    Friend WithEvents Panel240 As System.Windows.Forms.Panel
+    Friend WithEvents Panel201 As System.Windows.Forms.Panel
+    Friend WithEvents Panel202 As System.Windows.Forms.Panel
+    Friend WithEvents Panel203 As System.Windows.Forms.Panel
+    Friend WithEvents Panel204 As System.Windows.Forms.Panel
+    Friend WithEvents Panel205 As System.Windows.Forms.Panel
+    Friend WithEvents Panel206 As System.Windows.Forms.Panel
+    Friend WithEvents Panel207 As System.Windows.Forms.Panel
+    Friend WithEvents Panel208 As System.Windows.Forms.Panel
+    Friend WithEvents Panel209 As System.Windows.Forms.Panel
+    Friend WithEvents Panel210 As System.Windows.Forms.Panel
+    Friend WithEvents Panel211 As System.Windows.Forms.Panel
+    Friend WithEvents Panel212 As System.Windows.Forms.Panel
+    Friend WithEvents Panel213 As System.Windows.Forms.Panel
+    Friend WithEvents Panel214 As System.Windows.Forms.Panel
+    Friend WithEvents Panel215 As System.Windows.Forms.Panel
+    Friend WithEvents Panel216 As System.Windows.Forms.Panel
+End Class

@@ -1,0 +1,52 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel217 As System.Windows.Forms.Panel
+    Friend WithEvents Panel218 As System.Windows.Forms.Panel
+    Friend WithEvents Panel219 As System.Windows.Forms.Panel
+    Friend WithEvents Panel220 As System.Windows.Forms.Panel
+    Friend WithEvents Panel181 As System.Windows.Forms.Panel
+    Friend WithEvents Panel182 As System.Windows.Forms.Panel
+    Friend WithEvents Panel183 As System.Windows.Forms.Panel
+    Friend WithEvents Panel184 As System.Windows.Forms.Panel
+    Friend WithEvents Panel185 As System.Windows.Forms.Panel
+    Friend WithEvents Panel186 As System.Windows.Forms.Panel
+    Friend WithEvents Panel187 As System.Windows.Forms.Panel
+    Friend WithEvents Panel188 As System.Windows.Forms.Panel
+    Friend WithEvents Panel189 As System.Windows.Forms.Panel
+    Friend WithEvents Panel190 As System.Windows.Forms.Panel
+    Friend WithEvents Panel191 As System.Windows.Forms.Panel
+    Friend WithEvents Panel192 As System.Windows.Forms.Panel
+    Friend WithEvents Panel193 As System.Windows.Forms.Panel
+    Friend WithEvents Panel194 As System.Windows.Forms.Panel
+    Friend WithEvents Panel195 As System.Windows.Forms.Panel
+    Friend WithEvents Panel196 As System.Windows.Forms.Panel
+    Friend WithEvents Panel197 As System.Windows.Forms.Panel
+    Friend WithEvents Panel198 As System.Windows.Forms.Panel
+    Friend WithEvents Panel199 As System.Windows.Forms.Panel
+    Friend WithEvents Panel200 As System.Windows.Forms.Panel
+    Friend WithEvents Panel161 As System.Windows.Forms.Panel
+    Friend WithEvents Panel162 As System.Windows.Forms.Panel
+    Friend WithEvents Panel163 As System.Windows.Forms.Panel
+    Friend WithEvents Panel164 As System.Windows.Forms.Panel
+    Friend WithEvents Panel165 As System.Windows.Forms.Panel
+    Friend WithEvents Panel166 As System.Windows.Forms.Panel
+    Friend WithEvents Panel167 As System.Windows.Forms.Panel
+    Friend WithEvents Panel168 As System.Windows.Forms.Panel
+    Friend WithEvents Panel169 As System.Windows.Forms.Panel
+    Friend WithEvents Panel170 As System.Windows.Forms.Panel
+    Friend WithEvents Panel171 As System.Windows.Forms.Panel
+    Friend WithEvents Panel172 As System.Windows.Forms.Panel
+    Friend WithEvents Panel173 As System.Windows.Forms.Panel
+    Friend WithEvents Panel174 As System.Windows.Forms.Panel
+    Friend WithEvents Panel175 As System.Windows.Forms.Panel
+    Friend WithEvents Panel176 As System.Windows.Forms.Panel
+    Friend WithEvents Panel177 As System.Windows.Forms.Panel
+    Friend WithEvents Panel178 As System.Windows.Forms.Panel
+    Friend WithEvents Panel179 As System.Windows.Forms.Panel
+    Friend WithEvents Panel180 As System.Windows.Forms.Panel
+    Friend WithEvents Panel141 As System.Windows.Forms.Panel
+    Friend WithEvents Panel142 As System.Windows.Forms.Panel
+    Friend WithEvents Panel143 As System.Windows.Forms.Panel
+    Friend WithEvents Panel144 As System.Windows.Forms.Panel
+End Class

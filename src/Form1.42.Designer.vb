@@ -1,0 +1,52 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel145 As System.Windows.Forms.Panel
+    Friend WithEvents Panel146 As System.Windows.Forms.Panel
+    Friend WithEvents Panel147 As System.Windows.Forms.Panel
+    Friend WithEvents Panel148 As System.Windows.Forms.Panel
+    Friend WithEvents Panel149 As System.Windows.Forms.Panel
+    Friend WithEvents Panel150 As System.Windows.Forms.Panel
+    Friend WithEvents Panel151 As System.Windows.Forms.Panel
+    Friend WithEvents Panel152 As System.Windows.Forms.Panel
+    Friend WithEvents Panel153 As System.Windows.Forms.Panel
+    Friend WithEvents Panel154 As System.Windows.Forms.Panel
+    Friend WithEvents Panel155 As System.Windows.Forms.Panel
+    Friend WithEvents Panel156 As System.Windows.Forms.Panel
+    Friend WithEvents Panel157 As System.Windows.Forms.Panel
+    Friend WithEvents Panel158 As System.Windows.Forms.Panel
+    Friend WithEvents Panel159 As System.Windows.Forms.Panel
+    Friend WithEvents Panel160 As System.Windows.Forms.Panel
+    Friend WithEvents Panel121 As System.Windows.Forms.Panel
+    Friend WithEvents Panel122 As System.Windows.Forms.Panel
+    Friend WithEvents Panel123 As System.Windows.Forms.Panel
+    Friend WithEvents Panel124 As System.Windows.Forms.Panel
+    Friend WithEvents Panel125 As System.Windows.Forms.Panel
+    Friend WithEvents Panel126 As System.Windows.Forms.Panel
+    Friend WithEvents Panel127 As System.Windows.Forms.Panel
+    Friend WithEvents Panel128 As System.Windows.Forms.Panel
+    Friend WithEvents Panel129 As System.Windows.Forms.Panel
+    Friend WithEvents Panel130 As System.Windows.Forms.Panel
+    Friend WithEvents Panel131 As System.Windows.Forms.Panel
+    Friend WithEvents Panel132 As System.Windows.Forms.Panel
+    Friend WithEvents Panel133 As System.Windows.Forms.Panel
+    Friend WithEvents Panel134 As System.Windows.Forms.Panel
+    Friend WithEvents Panel135 As System.Windows.Forms.Panel
+    Friend WithEvents Panel136 As System.Windows.Forms.Panel
+    Friend WithEvents Panel137 As System.Windows.Forms.Panel
+    Friend WithEvents Panel138 As System.Windows.Forms.Panel
+    Friend WithEvents Panel139 As System.Windows.Forms.Panel
+    Friend WithEvents Panel140 As System.Windows.Forms.Panel
+    Friend WithEvents Panel101 As System.Windows.Forms.Panel
+    Friend WithEvents Panel102 As System.Windows.Forms.Panel
+    Friend WithEvents Panel103 As System.Windows.Forms.Panel
+    Friend WithEvents Panel104 As System.Windows.Forms.Panel
+    Friend WithEvents Panel105 As System.Windows.Forms.Panel
+    Friend WithEvents Panel106 As System.Windows.Forms.Panel
+    Friend WithEvents Panel107 As System.Windows.Forms.Panel
+    Friend WithEvents Panel108 As System.Windows.Forms.Panel
+    Friend WithEvents Panel109 As System.Windows.Forms.Panel
+    Friend WithEvents Panel110 As System.Windows.Forms.Panel
+    Friend WithEvents Panel111 As System.Windows.Forms.Panel
+    Friend WithEvents Panel112 As System.Windows.Forms.Panel
+End Class

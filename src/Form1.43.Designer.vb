@@ -1,0 +1,52 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel113 As System.Windows.Forms.Panel
+    Friend WithEvents Panel114 As System.Windows.Forms.Panel
+    Friend WithEvents Panel115 As System.Windows.Forms.Panel
+    Friend WithEvents Panel116 As System.Windows.Forms.Panel
+    Friend WithEvents Panel117 As System.Windows.Forms.Panel
+    Friend WithEvents Panel118 As System.Windows.Forms.Panel
+    Friend WithEvents Panel119 As System.Windows.Forms.Panel
+    Friend WithEvents Panel120 As System.Windows.Forms.Panel
+    Friend WithEvents Panel81 As System.Windows.Forms.Panel
+    Friend WithEvents Panel82 As System.Windows.Forms.Panel
+    Friend WithEvents Panel83 As System.Windows.Forms.Panel
+    Friend WithEvents Panel84 As System.Windows.Forms.Panel
+    Friend WithEvents Panel85 As System.Windows.Forms.Panel
+    Friend WithEvents Panel86 As System.Windows.Forms.Panel
+    Friend WithEvents Panel87 As System.Windows.Forms.Panel
+    Friend WithEvents Panel88 As System.Windows.Forms.Panel
+    Friend WithEvents Panel89 As System.Windows.Forms.Panel
+    Friend WithEvents Panel90 As System.Windows.Forms.Panel
+    Friend WithEvents Panel91 As System.Windows.Forms.Panel
+    Friend WithEvents Panel92 As System.Windows.Forms.Panel
+    Friend WithEvents Panel93 As System.Windows.Forms.Panel
+    Friend WithEvents Panel94 As System.Windows.Forms.Panel
+    Friend WithEvents Panel95 As System.Windows.Forms.Panel
+    Friend WithEvents Panel96 As System.Windows.Forms.Panel
+    Friend WithEvents Panel97 As System.Windows.Forms.Panel
+    Friend WithEvents Panel98 As System.Windows.Forms.Panel
+    Friend WithEvents Panel99 As System.Windows.Forms.Panel
+    Friend WithEvents Panel100 As System.Windows.Forms.Panel
+    Friend WithEvents Panel61 As System.Windows.Forms.Panel
+    Friend WithEvents Panel62 As System.Windows.Forms.Panel
+    Friend WithEvents Panel63 As System.Windows.Forms.Panel
+    Friend WithEvents Panel64 As System.Windows.Forms.Panel
+    Friend WithEvents Panel65 As System.Windows.Forms.Panel
+    Friend WithEvents Panel66 As System.Windows.Forms.Panel
+    Friend WithEvents Panel67 As System.Windows.Forms.Panel
+    Friend WithEvents Panel68 As System.Windows.Forms.Panel
+    Friend WithEvents Panel69 As System.Windows.Forms.Panel
+    Friend WithEvents Panel70 As System.Windows.Forms.Panel
+    Friend WithEvents Panel71 As System.Windows.Forms.Panel
+    Friend WithEvents Panel72 As System.Windows.Forms.Panel
+    Friend WithEvents Panel73 As System.Windows.Forms.Panel
+    Friend WithEvents Panel74 As System.Windows.Forms.Panel
+    Friend WithEvents Panel75 As System.Windows.Forms.Panel
+    Friend WithEvents Panel76 As System.Windows.Forms.Panel
+    Friend WithEvents Panel77 As System.Windows.Forms.Panel
+    Friend WithEvents Panel78 As System.Windows.Forms.Panel
+    Friend WithEvents Panel79 As System.Windows.Forms.Panel
+    Friend WithEvents Panel80 As System.Windows.Forms.Panel
+End Class

@@ -1,0 +1,51 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel35 As Panel
+    Friend WithEvents Panel6 As Panel
+    Friend WithEvents Panel36 As Panel
+    Friend WithEvents Panel5 As Panel
+    Friend WithEvents Panel37 As Panel
+    Friend WithEvents Panel4 As Panel
+    Friend WithEvents Panel38 As Panel
+    Friend WithEvents Panel3 As Panel
+    Friend WithEvents Panel39 As Panel
+    Friend WithEvents Panel2 As Panel
+    Friend WithEvents Panel40 As Panel
+    Friend WithEvents Panel1 As Panel
+    Friend WithEvents GridPanel1600 As Panel
+    Friend WithEvents Panel1561 As Panel
+    Friend WithEvents Panel1562 As Panel
+    Friend WithEvents Panel1563 As Panel
+    Friend WithEvents Panel1564 As Panel
+    Friend WithEvents Panel1565 As Panel
+    Friend WithEvents Panel1566 As Panel
+    Friend WithEvents Panel1567 As Panel
+    Friend WithEvents Panel1568 As Panel
+    Friend WithEvents Panel1569 As Panel
+    Friend WithEvents Panel1570 As Panel
+    Friend WithEvents Panel1571 As Panel
+    Friend WithEvents Panel1572 As Panel
+    Friend WithEvents Panel1573 As Panel
+    Friend WithEvents Panel1574 As Panel
+    Friend WithEvents Panel1575 As Panel
+    Friend WithEvents Panel1576 As Panel
+    Friend WithEvents Panel1577 As Panel
+    Friend WithEvents Panel1578 As Panel
+    Friend WithEvents Panel1579 As Panel
+    Friend WithEvents Panel1580 As Panel
+    Friend WithEvents Panel1581 As Panel
+    Friend WithEvents Panel1582 As Panel
+    Friend WithEvents Panel1583 As Panel
+    Friend WithEvents Panel1584 As Panel
+    Friend WithEvents Panel1585 As Panel
+    Friend WithEvents Panel1586 As Panel
+    Friend WithEvents Panel1587 As Panel
+    Friend WithEvents Panel1588 As Panel
+    Friend WithEvents Panel1589 As Panel
+    Friend WithEvents Panel1590 As Panel
+    Friend WithEvents Panel1591 As Panel
+    Friend WithEvents Panel1592 As Panel
+    Friend WithEvents Panel1593 As Panel
+    Friend WithEvents Panel1594 As Panel
+End Class

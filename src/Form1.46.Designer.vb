@@ -1,0 +1,50 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel1595 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1596 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1597 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1598 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1599 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1600 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1521 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1522 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1523 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1524 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1525 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1526 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1527 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1528 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1529 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1530 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1531 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1532 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1533 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1534 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1535 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1536 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1537 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1538 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1539 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1540 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1541 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1542 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1543 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1544 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1545 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1546 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1547 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1548 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1549 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1550 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1551 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1552 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1553 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1554 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1555 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1556 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1557 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1558 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1559 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1560 As System.Windows.Forms.Panel
+End Class

@@ -1,0 +1,50 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel1481 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1482 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1483 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1484 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1485 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1486 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1487 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1488 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1489 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1490 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1491 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1492 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1493 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1494 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1495 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1496 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1497 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1498 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1499 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1500 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1501 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1502 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1503 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1504 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1505 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1506 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1507 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1508 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1509 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1510 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1511 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1512 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1513 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1514 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1515 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1516 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1517 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1518 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1519 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1520 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1441 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1442 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1443 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1444 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1445 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1446 As System.Windows.Forms.Panel
+End Class

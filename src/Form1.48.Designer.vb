@@ -1,0 +1,50 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel1413 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1414 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1415 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1416 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1417 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1418 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1419 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1420 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1421 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1422 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1423 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1424 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1425 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1426 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1427 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1428 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1429 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1430 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1431 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1432 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1433 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1434 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1435 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1436 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1437 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1438 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1439 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1440 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1361 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1362 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1363 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1364 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1365 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1366 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1367 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1368 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1369 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1370 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1371 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1372 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1373 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1374 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1375 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1376 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1377 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1378 As System.Windows.Forms.Panel
+End Class

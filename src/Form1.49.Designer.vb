@@ -1,0 +1,50 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel1379 As Panel
+    Friend WithEvents Panel1380 As Panel
+    Friend WithEvents Panel1381 As Panel
+    Friend WithEvents Panel1382 As Panel
+    Friend WithEvents Panel1383 As Panel
+    Friend WithEvents Panel1384 As Panel
+    Friend WithEvents Panel1385 As Panel
+    Friend WithEvents Panel1386 As Panel
+    Friend WithEvents Panel1387 As Panel
+    Friend WithEvents Panel1388 As Panel
+    Friend WithEvents Panel1389 As Panel
+    Friend WithEvents Panel1390 As Panel
+    Friend WithEvents Panel1391 As Panel
+    Friend WithEvents Panel1392 As Panel
+    Friend WithEvents Panel1393 As Panel
+    Friend WithEvents Panel1394 As Panel
+    Friend WithEvents Panel1395 As Panel
+    Friend WithEvents Panel1396 As Panel
+    Friend WithEvents Panel1397 As Panel
+    Friend WithEvents Panel1398 As Panel
+    Friend WithEvents Panel1399 As Panel
+    Friend WithEvents Panel1400 As Panel
+    Friend WithEvents Panel1321 As Panel
+    Friend WithEvents Panel1322 As Panel
+    Friend WithEvents Panel1323 As Panel
+    Friend WithEvents Panel1324 As Panel
+    Friend WithEvents Panel1325 As Panel
+    Friend WithEvents Panel1326 As Panel
+    Friend WithEvents Panel1327 As Panel
+    Friend WithEvents Panel1328 As Panel
+    Friend WithEvents Panel1329 As Panel
+    Friend WithEvents Panel1330 As Panel
+    Friend WithEvents Panel1331 As Panel
+    Friend WithEvents Panel1332 As Panel
+    Friend WithEvents Panel1333 As Panel
+    Friend WithEvents Panel1334 As Panel
+    Friend WithEvents Panel1335 As Panel
+    Friend WithEvents Panel1336 As Panel
+    Friend WithEvents Panel1337 As Panel
+    Friend WithEvents Panel1338 As Panel
+    Friend WithEvents Panel1339 As Panel
+    Friend WithEvents Panel1340 As Panel
+    Friend WithEvents Panel1341 As Panel
+    Friend WithEvents Panel1342 As Panel
+    Friend WithEvents Panel1343 As Panel
+    Friend WithEvents Panel1344 As Panel
+End Class

@@ -1,0 +1,50 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel1345 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1346 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1347 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1348 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1349 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1350 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1351 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1352 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1353 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1354 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1355 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1356 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1357 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1358 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1359 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1360 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1301 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1302 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1303 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1304 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1305 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1306 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1307 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1308 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1309 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1310 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1311 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1312 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1313 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1314 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1315 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1316 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1317 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1318 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1319 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1320 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1601 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1602 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1603 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1604 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1605 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1606 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1607 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1608 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1609 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1610 As System.Windows.Forms.Panel
+End Class

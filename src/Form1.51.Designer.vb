@@ -1,0 +1,50 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel1611 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1612 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1613 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1614 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1615 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1616 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1617 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1618 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1619 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1620 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1621 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1622 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1623 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1624 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1625 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1626 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1627 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1628 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1629 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1630 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1631 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1632 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1633 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1634 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1635 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1636 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1637 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1638 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1639 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1640 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1641 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1642 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1643 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1644 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1645 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1646 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1647 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1648 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1649 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1650 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1651 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1652 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1653 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1654 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1655 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1656 As System.Windows.Forms.Panel
+End Class

@@ -1,0 +1,50 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel1749 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1750 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1751 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1752 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1753 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1754 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1755 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1756 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1757 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1758 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1759 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1760 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1761 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1762 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1763 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1764 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1765 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1766 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1767 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1768 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1769 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1770 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1771 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1772 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1773 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1774 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1775 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1776 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1777 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1778 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1779 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1780 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1781 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1782 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1783 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1784 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1785 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1786 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1787 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1788 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1789 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1790 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1791 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1792 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1793 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1794 As System.Windows.Forms.Panel
+End Class

@@ -1,0 +1,50 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel1841 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1842 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1843 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1844 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1845 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1846 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1847 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1848 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1849 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1850 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1851 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1852 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1853 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1854 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1855 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1856 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1857 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1858 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1859 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1860 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1861 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1862 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1863 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1864 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1865 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1866 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1867 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1868 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1869 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1870 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1871 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1872 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1873 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1874 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1875 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1876 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1877 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1878 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1879 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1880 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1881 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1882 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1883 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1884 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1885 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1886 As System.Windows.Forms.Panel
+End Class

@@ -1,0 +1,50 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel1887 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1888 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1889 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1890 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1891 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1892 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1893 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1894 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1895 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1896 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1897 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1898 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1899 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1900 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1901 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1902 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1903 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1904 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1905 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1906 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1907 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1908 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1909 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1910 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1911 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1912 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1913 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1914 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1915 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1916 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1917 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1918 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1919 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1920 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1921 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1922 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1923 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1924 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1925 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1926 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1927 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1928 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1929 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1930 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1931 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1932 As System.Windows.Forms.Panel
+End Class

@@ -1,0 +1,50 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel1933 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1934 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1935 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1936 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1937 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1938 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1939 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1940 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1941 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1942 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1943 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1944 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1945 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1946 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1947 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1948 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1949 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1950 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1951 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1952 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1953 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1954 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1955 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1956 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1957 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1958 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1959 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1960 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1961 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1962 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1963 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1964 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1965 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1966 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1967 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1968 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1969 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1970 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1971 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1972 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1973 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1974 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1975 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1976 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1977 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1978 As System.Windows.Forms.Panel
+End Class

@@ -1,0 +1,50 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel1979 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1980 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1981 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1982 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1983 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1984 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1985 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1986 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1987 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1988 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1989 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1990 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1991 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1992 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1993 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1994 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1995 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1996 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1997 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1998 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1999 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2000 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2001 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2002 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2003 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2004 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2005 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2006 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2007 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2008 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2009 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2010 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2011 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2012 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2013 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2014 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2015 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2016 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2017 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2018 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2019 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2020 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2021 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2022 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2023 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2024 As System.Windows.Forms.Panel
+End Class

@@ -1,0 +1,50 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel2025 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2026 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2027 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2028 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2029 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2030 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2031 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2032 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2033 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2034 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2035 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2036 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2037 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2038 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2039 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2040 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2041 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2042 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2043 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2044 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2045 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2046 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2047 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2048 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2049 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2050 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2051 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2052 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2053 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2054 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2055 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2056 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2057 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2058 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2059 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2060 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2061 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2062 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2063 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2064 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2065 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2066 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2067 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2068 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2069 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2070 As System.Windows.Forms.Panel
+End Class

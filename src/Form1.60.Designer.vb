@@ -1,0 +1,50 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel2071 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2072 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2073 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2074 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2075 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2076 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2077 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2078 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2079 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2080 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2081 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2082 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2083 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2084 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2085 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2086 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2087 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2088 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2089 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2090 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2091 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2092 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2093 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2094 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2095 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2096 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2097 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2098 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2099 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2100 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2101 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2102 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2103 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2104 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2105 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2106 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2107 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2108 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2109 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2110 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2111 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2112 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2113 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2114 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2115 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2116 As System.Windows.Forms.Panel
+End Class

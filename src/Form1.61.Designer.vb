@@ -1,0 +1,50 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel2117 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2118 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2119 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2120 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2121 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2122 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2123 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2124 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2125 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2126 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2127 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2128 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2129 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2130 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2131 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2132 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2133 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2134 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2135 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2136 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2137 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2138 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2139 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2140 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2141 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2142 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2143 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2144 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2145 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2146 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2147 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2148 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2149 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2150 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2151 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2152 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2153 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2154 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2155 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2156 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2157 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2158 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2159 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2160 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2161 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2162 As System.Windows.Forms.Panel
+End Class

@@ -1,0 +1,50 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel2163 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2164 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2165 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2166 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2167 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2168 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2169 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2170 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2171 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2172 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2173 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2174 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2175 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2176 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2177 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2178 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2179 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2180 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2181 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2182 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2183 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2184 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2185 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2186 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2187 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2188 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2189 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2190 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2191 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2192 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2193 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2194 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2195 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2196 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2197 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2198 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2199 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2200 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2201 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2202 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2203 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2204 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2205 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2206 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2207 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2208 As System.Windows.Forms.Panel
+End Class

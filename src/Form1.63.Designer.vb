@@ -1,0 +1,50 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel2209 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2210 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2211 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2212 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2213 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2214 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2215 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2216 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2217 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2218 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2219 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2220 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2221 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2222 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2223 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2224 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2225 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2226 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2227 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2228 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2229 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2230 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2231 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2232 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2233 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2234 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2235 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2236 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2237 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2238 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2239 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2240 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2241 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2242 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2243 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2244 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2245 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2246 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2247 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2248 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2249 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2250 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2251 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2252 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2253 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2254 As System.Windows.Forms.Panel
+End Class

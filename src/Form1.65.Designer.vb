@@ -1,0 +1,50 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel2301 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2302 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2303 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2304 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2305 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2306 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2307 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2308 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2309 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2310 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2311 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2312 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2313 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2314 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2315 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2316 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2317 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2318 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2319 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2320 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2321 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2322 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2323 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2324 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2325 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2326 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2327 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2328 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2329 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2330 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2331 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2332 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2333 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2334 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2335 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2336 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2337 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2338 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2339 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2340 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2342 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2343 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2344 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2345 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2346 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2347 As System.Windows.Forms.Panel
+End Class

@@ -1,0 +1,50 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel2348 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2349 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2350 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2351 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2352 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2353 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2354 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2355 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2356 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2357 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2358 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2359 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2360 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2361 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2362 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2363 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2364 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2365 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2366 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2367 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2368 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2369 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2370 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2371 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2372 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2373 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2374 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2375 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2376 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2377 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2378 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2379 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2380 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2381 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2382 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2383 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2384 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2385 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2386 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2387 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2388 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2389 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2390 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2391 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2392 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2393 As System.Windows.Forms.Panel
+End Class

@@ -1,0 +1,50 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel2394 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2395 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2396 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2397 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2398 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2399 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2400 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2401 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2402 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2403 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2404 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2405 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2406 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2407 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2408 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2409 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2410 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2411 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2412 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2413 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2414 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2415 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2416 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2417 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2418 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2419 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2420 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2421 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2422 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2423 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2424 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2425 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2426 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2427 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2428 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2429 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2430 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2431 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2432 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2433 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2434 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2435 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2436 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2437 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2438 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2439 As System.Windows.Forms.Panel
+End Class

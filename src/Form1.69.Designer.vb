@@ -1,0 +1,50 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel2532 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2533 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2534 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2535 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2536 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2537 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2538 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2539 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2540 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2541 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2542 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2543 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2544 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2545 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2546 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2547 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2548 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2549 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2550 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2551 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2552 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2553 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2554 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2555 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2556 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2557 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2558 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2559 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2560 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2561 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2562 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2563 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2564 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2565 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2566 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2567 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2568 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2569 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2570 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2571 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2572 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2573 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2574 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2575 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2576 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2577 As System.Windows.Forms.Panel
+End Class

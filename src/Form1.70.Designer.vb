@@ -1,0 +1,50 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel2578 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2579 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2580 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2581 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2582 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2583 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2584 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2585 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2586 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2587 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2588 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2589 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2590 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2591 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2592 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2593 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2594 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2595 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2596 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2597 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2598 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2599 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2600 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2601 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2602 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2603 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2604 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2605 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2606 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2607 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2608 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2609 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2610 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2611 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2612 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2613 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2614 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2615 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2616 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2617 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2618 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2619 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2620 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2621 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2622 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2623 As System.Windows.Forms.Panel
+End Class

@@ -1,0 +1,50 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel2624 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2625 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2626 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2627 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2628 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2629 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2630 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2631 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2632 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2633 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2634 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2635 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2636 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2637 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2638 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2639 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2640 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2641 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2642 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2643 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2644 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2645 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2646 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2647 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2648 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2649 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2650 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2651 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2652 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2653 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2654 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2655 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2656 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2657 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2658 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2659 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2660 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2661 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2662 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2663 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2664 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2665 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2666 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2667 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2668 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2669 As System.Windows.Forms.Panel
+End Class

@@ -1,0 +1,50 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel2670 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2671 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2672 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2673 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2674 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2675 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2676 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2677 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2678 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2679 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2680 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2681 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2682 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2683 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2684 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2685 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2686 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2687 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2688 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2689 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2690 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2691 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2692 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2693 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2694 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2695 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2696 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2697 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2698 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2699 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2700 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2701 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2702 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2703 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2704 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2705 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2706 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2707 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2708 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2709 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2710 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2711 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2712 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2713 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2714 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2715 As System.Windows.Forms.Panel
+End Class

@@ -1,0 +1,50 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel2716 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2717 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2718 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2719 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2720 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2721 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2722 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2723 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2724 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2725 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2726 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2727 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2728 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2729 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2730 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2731 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2732 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2733 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2734 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2735 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2736 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2737 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2738 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2739 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2740 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2741 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2742 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2743 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2744 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2745 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2746 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2747 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2748 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2749 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2750 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2751 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2752 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2753 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2754 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2755 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2756 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2757 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2758 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2759 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2760 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2761 As System.Windows.Forms.Panel
+End Class

@@ -1,0 +1,50 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel2854 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2855 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2856 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2857 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2858 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2859 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2860 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2861 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2862 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2863 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2864 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2865 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2866 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2867 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2868 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2869 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2870 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2871 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2872 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2873 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2874 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2875 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2876 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2877 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2878 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2879 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2880 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2881 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2882 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2883 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2884 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2885 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2886 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2887 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2888 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2889 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2890 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2891 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2892 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2893 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2894 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2895 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2896 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2897 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2898 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2899 As System.Windows.Forms.Panel
+End Class
