@@ -7,6 +7,8 @@ Partial Public Class Form1
 
     Public OpenName As String
     Public ProjectCommand As String
+    Public ExplorerLaunch As Boolean
+    Public savegrid As String
     Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
 
     Private Sub HelpClick()
