@@ -5,10 +5,6 @@ Partial Public Class Form1
     ''' Panel2900 is the highest-numbered cell wired to the click and hover handlers below.
     ''' </summary>
     Friend WithEvents Panel2900 As System.Windows.Forms.Panel
-    ''' <summary>
-    ''' Panel2341 is declared with WithEvents but is left out of both the Click and the MouseEnter
-    ''' Handles lists, so clicking or Shift-hovering over it never changes its colour.
-    ''' </summary>
     Friend WithEvents Panel2341 As System.Windows.Forms.Panel
     Friend WithEvents ColourPickerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ColourPickerToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
@@ -62,7 +58,7 @@ Partial Public Class Form1
     Public Shared Property BackgroundImageLocation As String
 
     ''' <summary>
-    ''' One handler serves 2899 cells: Panel1 to Panel2900, except Panel2341. A click always
+    ''' One handler serves 2900 cells: Panel1 to Panel2900. A click always
     ''' recolours the cell with the current colour, even when it already has that colour, and the
     ''' previous colour is not kept anywhere.
     ''' </summary>
@@ -300,7 +296,7 @@ Partial Public Class Form1
         Panel2311.Click, Panel2312.Click, Panel2313.Click, Panel2314.Click, Panel2315.Click, Panel2316.Click, Panel2317.Click, Panel2318.Click, Panel2319.Click, Panel2320.Click,
         Panel2321.Click, Panel2322.Click, Panel2323.Click, Panel2324.Click, Panel2325.Click, Panel2326.Click, Panel2327.Click, Panel2328.Click, Panel2329.Click, Panel2330.Click,
         Panel2331.Click, Panel2332.Click, Panel2333.Click, Panel2334.Click, Panel2335.Click, Panel2336.Click, Panel2337.Click, Panel2338.Click, Panel2339.Click, Panel2340.Click,
-        Panel2342.Click, Panel2343.Click, Panel2344.Click, Panel2345.Click, Panel2346.Click, Panel2347.Click, Panel2348.Click, Panel2349.Click, Panel2350.Click,
+        Panel2341.Click, Panel2342.Click, Panel2343.Click, Panel2344.Click, Panel2345.Click, Panel2346.Click, Panel2347.Click, Panel2348.Click, Panel2349.Click, Panel2350.Click,
         Panel2351.Click, Panel2352.Click, Panel2353.Click, Panel2354.Click, Panel2355.Click, Panel2356.Click, Panel2357.Click, Panel2358.Click, Panel2359.Click, Panel2360.Click,
         Panel2361.Click, Panel2362.Click, Panel2363.Click, Panel2364.Click, Panel2365.Click, Panel2366.Click, Panel2367.Click, Panel2368.Click, Panel2369.Click, Panel2370.Click,
         Panel2371.Click, Panel2372.Click, Panel2373.Click, Panel2374.Click, Panel2375.Click, Panel2376.Click, Panel2377.Click, Panel2378.Click, Panel2379.Click, Panel2380.Click,
@@ -360,13 +356,21 @@ Partial Public Class Form1
         ' control of another type to the list would make CType throw InvalidCastException on its
         ' first click.
         Dim PanelSender As Panel = CType(sender, Panel)
+        ' After the Colour Picker, the click takes this cell's colour into the slot instead.
+        If pickslot IsNot Nothing Then
+            pickslot.BackColor = PanelSender.BackColor
+            My.Settings(pickslot.Name) = PanelSender.BackColor
+            pickslot = Nothing
+            GridCursor(Cursors.Hand)
+            Return
+        End If
         ' colour is the current painting colour; Form1_Load and the slot-reset menu items keep it
         ' in step with Primary_Colour.BackColor.
         PanelSender.BackColor = colour
     End Sub
 
     ''' <summary>
-    ''' Hover painting for the same 2899 cells. MouseEnter fires once each time the pointer crosses
+    ''' Hover painting for the same 2900 cells. MouseEnter fires once each time the pointer crosses
     ''' into a cell, so moving around inside one cell paints it only once. Pressing Shift while
     ''' already over a cell does nothing until the pointer leaves that cell and comes back in.
     ''' </summary>
@@ -604,7 +608,7 @@ Partial Public Class Form1
         Panel2311.MouseEnter, Panel2312.MouseEnter, Panel2313.MouseEnter, Panel2314.MouseEnter, Panel2315.MouseEnter, Panel2316.MouseEnter, Panel2317.MouseEnter, Panel2318.MouseEnter, Panel2319.MouseEnter, Panel2320.MouseEnter,
         Panel2321.MouseEnter, Panel2322.MouseEnter, Panel2323.MouseEnter, Panel2324.MouseEnter, Panel2325.MouseEnter, Panel2326.MouseEnter, Panel2327.MouseEnter, Panel2328.MouseEnter, Panel2329.MouseEnter, Panel2330.MouseEnter,
         Panel2331.MouseEnter, Panel2332.MouseEnter, Panel2333.MouseEnter, Panel2334.MouseEnter, Panel2335.MouseEnter, Panel2336.MouseEnter, Panel2337.MouseEnter, Panel2338.MouseEnter, Panel2339.MouseEnter, Panel2340.MouseEnter,
-        Panel2342.MouseEnter, Panel2343.MouseEnter, Panel2344.MouseEnter, Panel2345.MouseEnter, Panel2346.MouseEnter, Panel2347.MouseEnter, Panel2348.MouseEnter, Panel2349.MouseEnter, Panel2350.MouseEnter,
+        Panel2341.MouseEnter, Panel2342.MouseEnter, Panel2343.MouseEnter, Panel2344.MouseEnter, Panel2345.MouseEnter, Panel2346.MouseEnter, Panel2347.MouseEnter, Panel2348.MouseEnter, Panel2349.MouseEnter, Panel2350.MouseEnter,
         Panel2351.MouseEnter, Panel2352.MouseEnter, Panel2353.MouseEnter, Panel2354.MouseEnter, Panel2355.MouseEnter, Panel2356.MouseEnter, Panel2357.MouseEnter, Panel2358.MouseEnter, Panel2359.MouseEnter, Panel2360.MouseEnter,
         Panel2361.MouseEnter, Panel2362.MouseEnter, Panel2363.MouseEnter, Panel2364.MouseEnter, Panel2365.MouseEnter, Panel2366.MouseEnter, Panel2367.MouseEnter, Panel2368.MouseEnter, Panel2369.MouseEnter, Panel2370.MouseEnter,
         Panel2371.MouseEnter, Panel2372.MouseEnter, Panel2373.MouseEnter, Panel2374.MouseEnter, Panel2375.MouseEnter, Panel2376.MouseEnter, Panel2377.MouseEnter, Panel2378.MouseEnter, Panel2379.MouseEnter, Panel2380.MouseEnter,

@@ -24,7 +24,7 @@ Partial Public Class Form1
     Friend WithEvents CuC2 As System.Windows.Forms.Button
     Friend WithEvents CuC1 As System.Windows.Forms.Button
 
-    Private Sub OvalShape24_Click(sender As Object, e As MouseEventArgs)
+    Private Sub OvalShape24_Click(sender As Object, e As MouseEventArgs) Handles CuC6.MouseClick
         ' Right clicks do nothing here; only other buttons pick the slot's colour.
         If e.Button = Windows.Forms.MouseButtons.Right Then
         Else
@@ -42,7 +42,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub OvalShape25_Click(sender As Object, e As MouseEventArgs)
+    Private Sub OvalShape25_Click(sender As Object, e As MouseEventArgs) Handles CuC7.MouseClick
         If e.Button = Windows.Forms.MouseButtons.Right Then
         Else
             If My.Settings.CuC7 = Color.White Then
@@ -53,7 +53,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub OvalShape26_Click(sender As Object, e As MouseEventArgs)
+    Private Sub OvalShape26_Click(sender As Object, e As MouseEventArgs) Handles CuC8.MouseClick
         If e.Button = Windows.Forms.MouseButtons.Right Then
         Else
             If My.Settings.CuC8 = Color.White Then
@@ -64,7 +64,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub OvalShape27_Click(sender As Object, e As MouseEventArgs)
+    Private Sub OvalShape27_Click(sender As Object, e As MouseEventArgs) Handles CuC9.MouseClick
         If e.Button = Windows.Forms.MouseButtons.Right Then
         Else
             If My.Settings.CuC9 = Color.White Then
@@ -75,7 +75,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub OvalShape28_Click(sender As Object, e As MouseEventArgs)
+    Private Sub OvalShape28_Click(sender As Object, e As MouseEventArgs) Handles CuC10.MouseClick
         If e.Button = Windows.Forms.MouseButtons.Right Then
         Else
             If My.Settings.CuC10 = Color.White Then
@@ -86,7 +86,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub OvalShape29_Click(sender As Object, e As MouseEventArgs)
+    Private Sub OvalShape29_Click(sender As Object, e As MouseEventArgs) Handles CuC1.MouseClick
         If e.Button = Windows.Forms.MouseButtons.Right Then
         Else
             ' This handler picks slot CuC1, even though the numbers in the names differ; the same
@@ -99,7 +99,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub OvalShape30_Click(sender As Object, e As MouseEventArgs)
+    Private Sub OvalShape30_Click(sender As Object, e As MouseEventArgs) Handles CuC2.MouseClick
         If e.Button = Windows.Forms.MouseButtons.Right Then
         Else
             If My.Settings.CuC2 = Color.White Then
@@ -110,7 +110,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub OvalShape1_Click(sender As Object, e As MouseEventArgs)
+    Private Sub OvalShape1_Click(sender As Object, e As MouseEventArgs) Handles CuC3.MouseClick
         If e.Button = Windows.Forms.MouseButtons.Right Then
         Else
             If My.Settings.CuC3 = Color.White Then
@@ -121,7 +121,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub OvalShape2_Click(sender As Object, e As MouseEventArgs)
+    Private Sub OvalShape2_Click(sender As Object, e As MouseEventArgs) Handles CuC4.MouseClick
         If e.Button = Windows.Forms.MouseButtons.Right Then
         Else
             If My.Settings.CuC4 = Color.White Then
@@ -132,7 +132,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub OvalShape31_Click(sender As Object, e As MouseEventArgs)
+    Private Sub OvalShape31_Click(sender As Object, e As MouseEventArgs) Handles CuC5.MouseClick
         If e.Button = Windows.Forms.MouseButtons.Right Then
         Else
             If My.Settings.CuC5 = Color.White Then
@@ -193,7 +193,7 @@ Partial Public Class Form1
         Primary_Colour.BackColor = Color.Black
     End Sub
 
-    Private Sub ToolStripMenuItem15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem15.Click
         Dim ColorChoice As New ColorDialog()
         If ColorChoice.ShowDialog() = Windows.Forms.DialogResult.Cancel Then Return
         CuC4.BackColor = ColorChoice.Color
@@ -207,16 +207,76 @@ Partial Public Class Form1
         Primary_Colour.BackColor = Color.Black
     End Sub
 
-    Private Sub ToolStripMenuItem17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem17.Click
         Dim ColorChoice As New ColorDialog()
         If ColorChoice.ShowDialog() = Windows.Forms.DialogResult.Cancel Then Return
         CuC5.BackColor = ColorChoice.Color
         My.Settings.CuC5 = ColorChoice.Color
     End Sub
 
-    Private Sub ToolStripMenuItem18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem18.Click
         My.Settings.CuC5 = Color.White
         CuC5.BackColor = Color.White
+        colour = Color.Black
+        Primary_Colour.BackColor = Color.Black
+    End Sub
+
+    ''' <summary>
+    ''' The slot that the Colour Picker fills from the next cell clicked; Nothing while painting.
+    ''' </summary>
+    Private pickslot As Button
+
+    Private Function Slots() As Button()
+        Return {CuC1, CuC2, CuC3, CuC4, CuC5, CuC6, CuC7, CuC8, CuC9, CuC10}
+    End Function
+
+    Private Sub Palette_Click(sender As Object, e As EventArgs) Handles Button1.Click, Button4.Click, Button5.Click, Button6.Click, Button7.Click, Button8.Click, Button9.Click, Button10.Click, Button11.Click, Button12.Click, Button13.Click, Button14.Click, Button15.Click, Button16.Click, Button17.Click, Button18.Click, Button19.Click, Button20.Click, Button21.Click, Button22.Click
+        colour = CType(sender, Button).BackColor
+        Primary_Colour.BackColor = colour
+    End Sub
+
+    Private Sub Primary_Colour_Click(sender As Object, e As EventArgs) Handles Primary_Colour.Click
+        Dim ColorChoice As New ColorDialog()
+        If ColorChoice.ShowDialog() = Windows.Forms.DialogResult.Cancel Then Return
+        colour = ColorChoice.Color
+        Primary_Colour.BackColor = ColorChoice.Color
+    End Sub
+
+    Private Sub Secondary_Colour_Click(sender As Object, e As EventArgs) Handles Secondary_Colour.Click
+        Dim ColorChoice As New ColorDialog()
+        If ColorChoice.ShowDialog() = Windows.Forms.DialogResult.Cancel Then Return
+        Secondary_Colour.BackColor = ColorChoice.Color
+    End Sub
+
+    Private Sub SwapColours(sender As Object, e As EventArgs) Handles PictureBox15.Click, SwapColoursToolStripMenuItem.Click
+        Dim primary As Color = Primary_Colour.BackColor
+        Primary_Colour.BackColor = Secondary_Colour.BackColor
+        Secondary_Colour.BackColor = primary
+        colour = Primary_Colour.BackColor
+    End Sub
+
+    Private Sub ColourPicker_Click(sender As Object, e As EventArgs) Handles ColourPickerToolStripMenuItem.Click, ColourPickerToolStripMenuItem1.Click, ColourPickerToolStripMenuItem2.Click, ColourPickerToolStripMenuItem3.Click, ColourPickerToolStripMenuItem4.Click, ColourPickerToolStripMenuItem5.Click, ColourPickerToolStripMenuItem6.Click, ColourPickerToolStripMenuItem7.Click, ColourPickerToolStripMenuItem8.Click, ColourPickerToolStripMenuItem9.Click
+        ' Each slot's context menu holds its own Colour Picker item.
+        Dim menu As ToolStrip = CType(sender, ToolStripMenuItem).Owner
+        For Each slot In Slots()
+            If slot.ContextMenuStrip Is menu Then pickslot = slot
+        Next
+        GridCursor(New Cursor(New IO.MemoryStream(My.Resources.eyedropper)))
+    End Sub
+
+    Private Sub GridCursor(ByVal pointer As Cursor)
+        For Each grid In {GridPanel400, GridPanel900, GridPanel1600}
+            For Each cell As Control In grid.Controls
+                cell.Cursor = pointer
+            Next
+        Next
+    End Sub
+
+    Private Sub Button24_Click(sender As Object, e As EventArgs) Handles Button24.Click
+        For Each slot In Slots()
+            My.Settings(slot.Name) = Color.White
+            slot.BackColor = Color.White
+        Next
         colour = Color.Black
         Primary_Colour.BackColor = Color.Black
     End Sub

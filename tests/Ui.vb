@@ -62,4 +62,49 @@ Module Ui
         End If
         Return main
     End Function
+
+    ''' <summary>Raises a control's event the way the control itself does, through its On... method.</summary>
+    Sub Raise(target As Object, method As String, Optional args As EventArgs = Nothing)
+        target.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, {If(args, EventArgs.Empty)})
+    End Sub
+
+    ''' <summary>
+    ''' Runs body; the first modal window it opens (a message box or a common dialog) is handed to answer.
+    ''' </summary>
+    Sub Answering(answer As Action(Of Form), body As Action)
+        Dim timer As New Windows.Forms.Timer() With {.Interval = 50}
+        AddHandler timer.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms
+                                       If f.Modal Then
+                                           timer.Stop()
+                                           answer(f)
+                                           Exit For
+                                       End If
+                                   Next
+                               End Sub
+        timer.Start()
+        body()
+        timer.Stop()
+    End Sub
+
+    ''' <summary>The common dialog (ColorDialog, SaveFileDialog...) that an open modal window shows.</summary>
+    Function DialogOf(Of T As CommonDialog)(window As Form) As T
+        Return CType(window.GetType().GetField("owner", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(window), T)
+    End Function
+
+    ''' <summary>Answers a colour dialog with the given colour.</summary>
+    Function Choose(c As Color) As Action(Of Form)
+        Return Sub(window)
+                   DialogOf(Of ColorDialog)(window).Color = c
+                   window.DialogResult = DialogResult.OK
+               End Sub
+    End Function
+
+    ''' <summary>Holds Shift down or lets it go, as the X keyboard state that Control.ModifierKeys reads.</summary>
+    Sub HoldShift(down As Boolean)
+        Dim x11 = GetType(Control).Assembly.GetType("System.Windows.Forms.XplatUIX11")
+        Dim keyboard = x11.GetField("Keyboard", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing)
+        Dim table = CType(keyboard.GetType().GetField("key_state_table", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(keyboard), Byte())
+        table(Keys.ShiftKey) = If(down, CByte(&H80), CByte(0))
+    End Sub
 End Module
