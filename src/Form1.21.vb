@@ -683,6 +683,68 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
+    ''' Every cell of the three grids.
+    ''' </summary>
+    Private Iterator Function Cells() As IEnumerable(Of Control)
+        For Each grid In {GridPanel400, GridPanel900, GridPanel1600}
+            For Each cell As Control In grid.Controls
+                Yield cell
+            Next
+        Next
+    End Function
+
+    ''' <summary>
+    ''' Shows an option picture as chosen (its On picture on LimeGreen) or not (Off on the grey).
+    ''' </summary>
+    Private Sub MarkOption(picture As PictureBox, chosen As Boolean, onImage As Image, offImage As Image)
+        picture.BackgroundImage = If(chosen, onImage, offImage)
+        picture.BackColor = If(chosen, Color.LimeGreen, Color.FromArgb(242, 242, 242))
+    End Sub
+
+    Private Sub PictureBox5_Click(sender As Object, e As EventArgs) Handles PictureBox5.Click
+        Dim lines As Boolean = Panel1.BorderStyle = BorderStyle.None
+        For Each cell As Panel In Cells()
+            cell.BorderStyle = If(lines, BorderStyle.FixedSingle, BorderStyle.None)
+        Next
+        MarkOption(PictureBox5, lines, My.Resources._On, My.Resources.Off)
+    End Sub
+
+    Private Sub GridSize_Click(sender As Object, e As EventArgs) Handles PictureBox3.Click, PictureBox12.Click, PictureBox4.Click
+        ShowGrid(CType(sender, PictureBox))
+    End Sub
+
+    ''' <summary>
+    ''' Shows the grid of the size picture given (PictureBox3 small, PictureBox12 medium, PictureBox4
+    ''' large) and hides the other two.
+    ''' </summary>
+    Private Sub ShowGrid(choice As PictureBox)
+        GridPanel400.Visible = choice Is PictureBox3
+        GridPanel900.Visible = choice Is PictureBox12
+        GridPanel1600.Visible = choice Is PictureBox4
+        For Each picture In {PictureBox3, PictureBox12, PictureBox4}
+            MarkOption(picture, picture Is choice, My.Resources.On_Large, My.Resources.Off_Large)
+        Next
+    End Sub
+
+    Private Sub PictureBox6_Click(sender As Object, e As EventArgs) Handles PictureBox6.Click
+        SaveUploadBox.Visible = True
+    End Sub
+
+    ''' <summary>
+    ''' The grid of exported images: PictureBox16 none, PictureBox14 black.
+    ''' </summary>
+    Private Sub ImageGrid_Click(sender As Object, e As EventArgs) Handles PictureBox16.Click, PictureBox14.Click
+        savegrid = If(sender Is PictureBox14, "black", "")
+        For Each choice In {PictureBox16, PictureBox14}
+            MarkOption(choice, choice Is sender, My.Resources._On, My.Resources.Off)
+        Next
+    End Sub
+
+    Private Sub Button25_Click(sender As Object, e As EventArgs) Handles Button25.Click
+        SaveUploadBox.Visible = False
+    End Sub
+
+    ''' <summary>
     ''' Runs for every close of this form, whether the close comes from the title bar, from code or
     ''' from the system, so the save prompt appears each time.
     ''' </summary>

@@ -265,10 +265,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub GridCursor(ByVal pointer As Cursor)
-        For Each grid In {GridPanel400, GridPanel900, GridPanel1600}
-            For Each cell As Control In grid.Controls
-                cell.Cursor = pointer
-            Next
+        For Each cell In Cells()
+            cell.Cursor = pointer
         Next
     End Sub
 

@@ -25,6 +25,44 @@ Partial Public Class Form1
         End If
     End Sub
 
+    ''' <summary>
+    ''' The pictures of the toolbar: ...Button1 at rest, ...Button2 under the pointer.
+    ''' </summary>
+    Private Shared ReadOnly ToolbarPictures As New Dictionary(Of String, String) From {
+        {"PictureBox2", "NewButton"}, {"PictureBox17", "OpenButton"}, {"PictureBox19", "SaveButton"}, {"PictureBox20", "ImageButton"},
+        {"PictureBox21", "UploadButton"}, {"PictureBox22", "HelpButton"}, {"PictureBox23", "AboutButton"}, {"PictureBox24", "ThemeButton"}}
+
+    Private Sub Toolbar_MouseEnter(sender As Object, e As EventArgs) Handles PictureBox2.MouseEnter, PictureBox17.MouseEnter, PictureBox19.MouseEnter, PictureBox20.MouseEnter, PictureBox21.MouseEnter, PictureBox22.MouseEnter, PictureBox23.MouseEnter, PictureBox24.MouseEnter
+        Dim picture = CType(sender, PictureBox)
+        picture.BackgroundImage = CType(My.Resources.ResourceManager.GetObject(ToolbarPictures(picture.Name) & "2"), Image)
+    End Sub
+
+    Private Sub Toolbar_MouseLeave(sender As Object, e As EventArgs) Handles PictureBox2.MouseLeave, PictureBox17.MouseLeave, PictureBox19.MouseLeave, PictureBox20.MouseLeave, PictureBox21.MouseLeave, PictureBox22.MouseLeave, PictureBox23.MouseLeave, PictureBox24.MouseLeave
+        Dim picture = CType(sender, PictureBox)
+        picture.BackgroundImage = CType(My.Resources.ResourceManager.GetObject(ToolbarPictures(picture.Name) & "1"), Image)
+    End Sub
+
+    Private Sub PictureBox6_MouseEnter(sender As Object, e As EventArgs) Handles PictureBox6.MouseEnter
+        PictureBox6.BackgroundImage = My.Resources.SettingsArrow_Enter
+    End Sub
+
+    Private Sub PictureBox6_MouseLeave(sender As Object, e As EventArgs) Handles PictureBox6.MouseLeave
+        PictureBox6.BackgroundImage = My.Resources.SettingsArrow
+    End Sub
+
+    ''' <summary>
+    ''' Steps through the themes that Form1_Load knows and shows the new one's picture.
+    ''' </summary>
+    Private Sub PictureBox24_Click(sender As Object, e As EventArgs) Handles PictureBox24.Click
+        Dim themes() As String = {"yellow", "red", "purple", "green", "blue", "orange"}
+        My.Settings.theme = themes((Array.IndexOf(themes, My.Settings.theme) + 1) Mod themes.Length)
+        MenuPanelBckg.BackgroundImage = CType(My.Resources.ResourceManager.GetObject(StrConv(My.Settings.theme, VbStrConv.ProperCase)), Image)
+    End Sub
+
+    Private Sub PictureBox23_Click(sender As Object, e As EventArgs) Handles PictureBox23.Click
+        MsgBox("Pixel Art" & vbNewLine & "Version " & Application.ProductVersion, vbInformation, "About Pixel Art")
+    End Sub
+
     Private Sub OpenFileDialog1_FileOk(sender As Object, e As System.ComponentModel.CancelEventArgs)
         ' Set before Form9 is shown, along with OpenName.
         ProjectCommand = "open"

@@ -107,4 +107,14 @@ Module Ui
         Dim table = CType(keyboard.GetType().GetField("key_state_table", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(keyboard), Byte())
         table(Keys.ShiftKey) = If(down, CByte(&H80), CByte(0))
     End Sub
+
+    ''' <summary>The text of an open message box.</summary>
+    Function MessageText(window As Form) As String
+        Return CStr(window.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(window))
+    End Function
+
+    ''' <summary>Whether two of the program's flat placeholder pictures are the same one.</summary>
+    Function SamePicture(shown As Image, resource As Image) As Boolean
+        Return CType(shown, Bitmap).GetPixel(0, 0) = CType(resource, Bitmap).GetPixel(0, 0)
+    End Function
 End Module
