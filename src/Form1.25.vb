@@ -63,7 +63,22 @@ Partial Public Class Form1
         MsgBox("Pixel Art" & vbNewLine & "Version " & Application.ProductVersion, vbInformation, "About Pixel Art")
     End Sub
 
-    Private Sub OpenFileDialog1_FileOk(sender As Object, e As System.ComponentModel.CancelEventArgs)
+    Private Sub New_Click(sender As Object, e As EventArgs) Handles PictureBox2.Click, NewToolStripMenuItem.Click
+        NewProject()
+    End Sub
+
+    Private Sub Save_Click(sender As Object, e As EventArgs) Handles PictureBox19.Click, SaveToolStripMenuItem.Click
+        If SaveFileDialog1.ShowDialog() = DialogResult.OK Then
+            ProjectCommand = "save"
+            Form9.Show()
+        End If
+    End Sub
+
+    Private Sub Open_Click(sender As Object, e As EventArgs) Handles PictureBox17.Click, OpenToolStripMenuItem.Click
+        OpenFileDialog1.ShowDialog()
+    End Sub
+
+    Private Sub OpenFileDialog1_FileOk(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles OpenFileDialog1.FileOk
         ' Set before Form9 is shown, along with OpenName.
         ProjectCommand = "open"
         Dim filePath As String = OpenFileDialog1.FileName

@@ -47,7 +47,7 @@ Public Class DrawingTests
     Public Sub PrimaryColourIsChosenInTheColourDialog()
         Ui.Run(Sub()
                    Dim main = Ui.MainForm()
-                   Ui.Answering(Ui.Choose(Color.Teal), Sub() Ui.Raise(main.Primary_Colour, "OnClick"))
+                   Ui.Answering(Sub() Ui.Raise(main.Primary_Colour, "OnClick"), Ui.Choose(Color.Teal))
                    Assert.Equal(Color.Teal, main.Primary_Colour.BackColor)
                    Assert.Equal(Color.Teal, main.colour)
                End Sub)

@@ -92,12 +92,9 @@ Public Class OptionsTests
     Public Sub AboutNamesTheProgramAndItsVersion()
         Ui.Run(Sub()
                    Dim main = Ui.MainForm()
-                   Dim text As String = Nothing
-                   Ui.Answering(Sub(box)
-                                    text = Ui.MessageText(box)
-                                    box.DialogResult = DialogResult.OK
-                                End Sub,
-                                Sub() Ui.Raise(main.PictureBox23, "OnClick"))
+                   Dim shown As New List(Of String)
+                   Ui.Answering(Sub() Ui.Raise(main.PictureBox23, "OnClick"), Ui.Reply(DialogResult.OK, shown))
+                   Dim text = shown.Single()
                    Assert.StartsWith("Pixel Art", text)
                    Assert.Contains("Version " & Application.ProductVersion, text)
                End Sub)

@@ -8,6 +8,7 @@ Imports System.Threading
 ''' messages pumped, and reaches the main form the way My.Application makes it.
 ''' </summary>
 Module Ui
+    Private Const Hidden As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public
     Private ReadOnly Work As New BlockingCollection(Of Action)
     Private ReadOnly Worker As Thread = StartWorker()
 
@@ -48,14 +49,25 @@ Module Ui
         Loop While Date.Now < until
     End Sub
 
+    ''' <summary>Pumps messages until the condition holds.</summary>
+    Sub PumpUntil(condition As Func(Of Boolean), Optional seconds As Integer = 10)
+        Dim until = Date.Now.AddSeconds(seconds)
+        Do Until condition()
+            Assert.True(Date.Now < until, "timed out")
+            Application.DoEvents()
+            Thread.Sleep(10)
+        Loop
+    End Sub
+
     ''' <summary>
-    ''' The form that My.Application's OnCreateMainForm makes the main form, shown and loaded.
+    ''' The form that My.Application's OnCreateMainForm makes the main form, shown and loaded,
+    ''' started with the given command line.
     ''' </summary>
-    Function MainForm() As Pixel_Art_9.Form1
+    Function MainForm(ParamArray commandLine As String()) As Pixel_Art_9.Form1
         Dim app = Pixel_Art_9.My.MyProject.Application
-        Dim flags = BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public
-        app.GetType().GetMethod("OnCreateMainForm", flags).Invoke(app, Nothing)
-        Dim main = CType(app.GetType().GetProperty("MainForm", flags).GetValue(app), Pixel_Art_9.Form1)
+        app.GetType().GetProperty("InternalCommandLine", Hidden).SetValue(app, Array.AsReadOnly(commandLine))
+        app.GetType().GetMethod("OnCreateMainForm", Hidden).Invoke(app, Nothing)
+        Dim main = CType(app.GetType().GetProperty("MainForm", Hidden).GetValue(app), Pixel_Art_9.Form1)
         If Not main.Visible Then
             main.Show()
             Pump()
@@ -65,31 +77,37 @@ Module Ui
 
     ''' <summary>Raises a control's event the way the control itself does, through its On... method.</summary>
     Sub Raise(target As Object, method As String, Optional args As EventArgs = Nothing)
-        target.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, {If(args, EventArgs.Empty)})
+        target.GetType().GetMethod(method, Hidden).Invoke(target, {If(args, EventArgs.Empty)})
     End Sub
 
     ''' <summary>
-    ''' Runs body; the first modal window it opens (a message box or a common dialog) is handed to answer.
+    ''' Runs body; each modal window it opens (a message box or a common dialog) is handed to the
+    ''' next of answers, in turn.
     ''' </summary>
-    Sub Answering(answer As Action(Of Form), body As Action)
+    Sub Answering(body As Action, ParamArray answers As Action(Of Form)())
+        Dim answered As New List(Of Form)
         Dim timer As New Windows.Forms.Timer() With {.Interval = 50}
         AddHandler timer.Tick, Sub()
                                    For Each f As Form In Application.OpenForms
-                                       If f.Modal Then
-                                           timer.Stop()
-                                           answer(f)
+                                       If f.Modal AndAlso Not answered.Contains(f) AndAlso answered.Count < answers.Length Then
+                                           answered.Add(f)
+                                           answers(answered.Count - 1)(f)
                                            Exit For
                                        End If
                                    Next
                                End Sub
         timer.Start()
-        body()
-        timer.Stop()
+        Try
+            body()
+        Finally
+            timer.Stop()
+        End Try
+        Assert.Equal(answers.Length, answered.Count)
     End Sub
 
     ''' <summary>The common dialog (ColorDialog, SaveFileDialog...) that an open modal window shows.</summary>
     Function DialogOf(Of T As CommonDialog)(window As Form) As T
-        Return CType(window.GetType().GetField("owner", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(window), T)
+        Return CType(window.GetType().GetField("owner", Hidden).GetValue(window), T)
     End Function
 
     ''' <summary>Answers a colour dialog with the given colour.</summary>
@@ -100,18 +118,30 @@ Module Ui
                End Sub
     End Function
 
+    ''' <summary>Answers a file dialog with the given path, as if typed and confirmed.</summary>
+    Function FileAnswer(path As String) As Action(Of Form)
+        Return Sub(window)
+                   Dim dialog = DialogOf(Of FileDialog)(window)
+                   CType(GetType(FileDialog).GetField("fileNameComboBox", Hidden).GetValue(dialog), ComboBox).Text = path
+                   CType(GetType(FileDialog).GetField("openSaveButton", Hidden).GetValue(dialog), Button).PerformClick()
+               End Sub
+    End Function
+
+    ''' <summary>Answers a message box with the given button, adding its text to shown.</summary>
+    Function Reply(result As DialogResult, Optional shown As List(Of String) = Nothing) As Action(Of Form)
+        Return Sub(box)
+                   If shown IsNot Nothing Then shown.Add(CStr(box.GetType().GetField("msgbox_text", Hidden).GetValue(box)))
+                   box.DialogResult = result
+               End Sub
+    End Function
+
     ''' <summary>Holds Shift down or lets it go, as the X keyboard state that Control.ModifierKeys reads.</summary>
     Sub HoldShift(down As Boolean)
         Dim x11 = GetType(Control).Assembly.GetType("System.Windows.Forms.XplatUIX11")
         Dim keyboard = x11.GetField("Keyboard", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing)
-        Dim table = CType(keyboard.GetType().GetField("key_state_table", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(keyboard), Byte())
+        Dim table = CType(keyboard.GetType().GetField("key_state_table", Hidden).GetValue(keyboard), Byte())
         table(Keys.ShiftKey) = If(down, CByte(&H80), CByte(0))
     End Sub
-
-    ''' <summary>The text of an open message box.</summary>
-    Function MessageText(window As Form) As String
-        Return CStr(window.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(window))
-    End Function
 
     ''' <summary>Whether two of the program's flat placeholder pictures are the same one.</summary>
     Function SamePicture(shown As Image, resource As Image) As Boolean
