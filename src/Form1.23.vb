@@ -279,6 +279,10 @@ Partial Public Class Form1
         Primary_Colour.BackColor = Color.Black
     End Sub
 
+    Private Sub Image_Click(sender As Object, e As EventArgs) Handles PictureBox20.Click, ExportToolStripMenuItem.Click
+        SaveImage()
+    End Sub
+
     Private Sub SaveImage()
         ' Both flags are cleared before any save window is shown, so they are already False when a
         ' window opens.

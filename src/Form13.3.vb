@@ -4,11 +4,10 @@ Partial Public Class Form13
 
     ''' <summary>
     ''' Fills this window's cells from the matching cells on Form1, then raises the window and
-    ''' starts both timers. It has no Handles clause, so it runs only if it is attached to the Load
-    ''' event with AddHandler. Each step depends on the one before it, because the first error skips
-    ''' everything after it.
+    ''' starts both timers, when the form loads. Each step depends on the one before it, because the
+    ''' first error skips everything after it.
     ''' </summary>
-    Private Sub Form13_Load(sender As Object, e As EventArgs)
+    Private Sub Form13_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         ' From here on, any runtime error in any of the 1600 copies jumps straight to Err_Handler.
         ' The remaining copies are skipped, and so are BringToFront and both timer starts. Cells

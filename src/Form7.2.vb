@@ -8,7 +8,7 @@ Partial Public Class Form7
     ''' breaks that pairing. The colours are copied once, when the form loads, and this method does
     ''' not follow later edits on the canvas.
     ''' </summary>
-    Private Sub Form7_Load(sender As Object, e As EventArgs)
+    Private Sub Form7_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Any run-time error from here on jumps to the handler at label 5, and every step after
         ' the failing line is skipped. A fault partway through therefore leaves some cells
         ' bordered or coloured and the rest at their designer values. In that case the form is not
