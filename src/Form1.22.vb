@@ -11,7 +11,7 @@ Partial Public Class Form1
     Public HelpURL As String
     Public papublink As String
     Dim objRandom As Random
-    Private Sub BackgroundWorker1_DoWork(sender As System.Object, e As System.ComponentModel.DoWorkEventArgs)
+    Private Sub BackgroundWorker1_DoWork(sender As System.Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
         ' If "<pa>" or "#" is absent, Split(...)(1) throws. Control then jumps to the handler,
         ' which exits the sub and so also skips the help URL fetch.
         On Error GoTo update
@@ -19,7 +19,7 @@ Partial Public Class Form1
         ServicePointManager.SecurityProtocol = ServicePointManager.SecurityProtocol Or SecurityProtocolType.Tls12
         ' When offline, the update check is skipped silently, with no error box.
         If My.Computer.Network.IsAvailable = True Then
-            Dim request As HttpWebRequest = WebRequest.Create("https://pastebin.com/raw.php?i=ygF43uYX")
+            Dim request As HttpWebRequest = WebRequest.Create(My.Settings.pastehost & "/raw.php?i=ygF43uYX")
             Dim responsepa As HttpWebResponse = request.GetResponse
             Dim reader1 As New StreamReader(responsepa.GetResponseStream)
             Dim retrieveparesponse As String
@@ -35,7 +35,7 @@ Partial Public Class Form1
             If currentversion.Contains(gpv) Then
                 My.Settings.updateavailable = "False"
             Else
-                Dim request1 As HttpWebRequest = WebRequest.Create("https://pastebin.com/raw.php?i=WK3KpKLV")
+                Dim request1 As HttpWebRequest = WebRequest.Create(My.Settings.pastehost & "/raw.php?i=WK3KpKLV")
                 Dim response1 As WebResponse = request1.GetResponse
                 Dim dataStream1 As IO.Stream = response1.GetResponseStream
                 Dim reader2 As New IO.StreamReader(dataStream1)
@@ -46,14 +46,15 @@ Partial Public Class Form1
                 NotifyIcon1.BalloonTipText = "Pixel Art " + retrieveparesponse + " is available for download. Click here to download it now."
                 NotifyIcon1.BalloonTipIcon = ToolTipIcon.Info
                 NotifyIcon1.Visible = True
-                NotifyIcon1.ShowBalloonTip(500)
+                ' The balloon is a window of the form's own thread, not of this worker's.
+                Me.BeginInvoke(Sub() NotifyIcon1.ShowBalloonTip(500))
             End If
         End If
         ' This replaces the earlier handler, so errors from here on show the help page code
         ' instead.
         On Error GoTo hp
         If My.Computer.Network.IsAvailable = True Then
-            Dim request As HttpWebRequest = WebRequest.Create("https://pastebin.com/raw.php?i=whg9n3H3")
+            Dim request As HttpWebRequest = WebRequest.Create(My.Settings.pastehost & "/raw.php?i=whg9n3H3")
             Dim response As WebResponse = request.GetResponse
             Dim dataStream As IO.Stream = response.GetResponseStream
             Dim reader As New IO.StreamReader(dataStream)
@@ -90,7 +91,7 @@ still:
         AdvertisementNumber = GetRandomNumber(1, 10)
         Label1.Text = AdvertisementNumber.ToString
 
-        Dim request As HttpWebRequest = WebRequest.Create("https://pastebin.com/raw.php?i=NNahf7zc")
+        Dim request As HttpWebRequest = WebRequest.Create(My.Settings.pastehost & "/raw.php?i=NNahf7zc")
         Dim response As WebResponse = request.GetResponse
         Dim dataStream As IO.Stream = response.GetResponseStream
         Dim reader As New IO.StreamReader(dataStream)
@@ -195,5 +196,25 @@ still:
 display:
         MsgBox("An error has occured (Error Code MZE-B1x8).", MsgBoxStyle.Critical, "An Error Has Occured")
         Exit Sub
+    End Sub
+
+    ''' <summary>
+    ''' The update balloon's "Click here to download it now" opens the link DoWork fetched.
+    ''' </summary>
+    Private Sub NotifyIcon1_BalloonTipClicked(sender As Object, e As EventArgs) Handles NotifyIcon1.BalloonTipClicked
+        Process.Start(papublink)
+    End Sub
+
+    ''' <summary>
+    ''' Form1_Load starts Timer3 once the worker runs; the advert is shown once.
+    ''' </summary>
+    Private Sub Timer3_Tick(sender As Object, e As EventArgs) Handles Timer3.Tick
+        Timer3.Enabled = False
+        objRandom = New Random()
+        SynergyAdvertisingSystem()
+    End Sub
+
+    Private Sub SAS_Image_Click(sender As Object, e As EventArgs) Handles SAS_Image.Click
+        Process.Start(SAS_Image.ImageLocation)
     End Sub
 End Class

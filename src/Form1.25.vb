@@ -11,6 +11,16 @@ Partial Public Class Form1
     Public savegrid As String
     Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
 
+    Private Sub Upload_Click(sender As Object, e As EventArgs) Handles PictureBox21.Click, UploadToolStripMenuItem.Click
+        SaveImage()
+        ' Set after SaveImage, which clears it; the image window's timer reads it later.
+        My.Settings.cloudupload = True
+    End Sub
+
+    Private Sub PictureBox22_Click(sender As Object, e As EventArgs) Handles PictureBox22.Click
+        HelpClick()
+    End Sub
+
     Private Sub HelpClick()
         ' An empty link is ambiguous: while the worker is still busy the fetch may yet succeed,
         ' otherwise it has failed.

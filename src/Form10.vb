@@ -23,7 +23,7 @@ Public Class Form10
                                    System.Web.HttpUtility.UrlEncode(System.Convert.ToBase64String(imageData)) & "&" &
                                    System.Web.HttpUtility.UrlEncode("key", System.Text.Encoding.UTF8) & "=" &
                                    System.Web.HttpUtility.UrlEncode(Key, System.Text.Encoding.UTF8)
-        Dim request As System.Net.HttpWebRequest = DirectCast(System.Net.WebRequest.Create("https://api.imgur.com/2/upload.xml"), System.Net.HttpWebRequest)
+        Dim request As System.Net.HttpWebRequest = DirectCast(System.Net.WebRequest.Create(My.Settings.imagehost & "/2/upload.xml"), System.Net.HttpWebRequest)
         request.Method = "POST"
         request.ContentType = "application/x-www-form-urlencoded"
         ' Turning off Expect: 100-continue sends the body at once instead of waiting for the

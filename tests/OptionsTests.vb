@@ -96,7 +96,9 @@ Public Class OptionsTests
                    Ui.Answering(Sub() Ui.Raise(main.PictureBox23, "OnClick"), Ui.Reply(DialogResult.OK, shown))
                    Dim text = shown.Single()
                    Assert.StartsWith("Pixel Art", text)
-                   Assert.Contains("Version " & Application.ProductVersion, text)
+                   ' The plain version number, with no source revision after it.
+                   Assert.EndsWith("Version " & Ui.ProgramVersion, text)
+                   Assert.Matches("^[0-9.]+$", Ui.ProgramVersion)
                End Sub)
     End Sub
 End Class

@@ -1,4 +1,5 @@
 Imports System.Collections.Concurrent
+Imports System.IO
 Imports System.Reflection
 Imports System.Runtime.ExceptionServices
 Imports System.Threading
@@ -11,6 +12,43 @@ Module Ui
     Private Const Hidden As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public
     Private ReadOnly Work As New BlockingCollection(Of Action)
     Private ReadOnly Worker As Thread = StartWorker()
+
+    ''' <summary>The program's version, as its Application.ProductVersion gives it.</summary>
+    Friend ReadOnly ProgramVersion As String = GetType(Pixel_Art_9.Form1).Assembly.GetCustomAttribute(Of AssemblyInformationalVersionAttribute)().InformationalVersion
+
+    ''' <summary>The folder of the stand-in hosts (stubs/) that the program's two host settings name.</summary>
+    Friend ReadOnly Pastes As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"))).FullName
+    Friend ReadOnly Hosts As HostStandIn.HostStandIn = StartHosts()
+
+    Private Function StartHosts() As HostStandIn.HostStandIn
+        Dim probe As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        probe.Start()
+        Dim port = CType(probe.LocalEndpoint, Net.IPEndPoint).Port
+        probe.Stop()
+        Dim host As New HostStandIn.HostStandIn(Pastes, port)
+        host.Start()
+        Pixel_Art_9.My.MySettings.Default("pastehost") = host.Address
+        Pixel_Art_9.My.MySettings.Default("imagehost") = host.Address
+        ' Pastes that let every start go quietly: this very version, a help link and adverts.
+        Paste("ygF43uYX", "<pa>" & ProgramVersion & "</pa>")
+        Paste("WK3KpKLV", "#" & host.Address & "/download*")
+        Paste("whg9n3H3", "<url>" & host.Address & "/help</url>")
+        Paste("NNahf7zc", Adverts(Enumerable.Repeat(host.Address & "/advert.png", 10)))
+        Using advert As New Bitmap(260, 40)
+            advert.Save(Path.Combine(Pastes, "advert.png"))
+        End Using
+        Return host
+    End Function
+
+    ''' <summary>Puts text into the stand-in's paste of that ID.</summary>
+    Sub Paste(id As String, text As String)
+        File.WriteAllText(Path.Combine(Pastes, id), text)
+    End Sub
+
+    ''' <summary>The advert list paste of ten entries, each opened by its marker.</summary>
+    Function Adverts(entries As IEnumerable(Of String)) As String
+        Return String.Concat("!@#$%^&*()".Zip(entries, Function(marker, entry) marker & entry)) & "~"
+    End Function
 
     Private Function StartWorker() As Thread
         Dim t As New Thread(Sub()

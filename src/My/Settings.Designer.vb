@@ -266,6 +266,24 @@ Namespace My
                 Me("theme") = value
             End Set
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://pastebin.com")>  _
+        Public ReadOnly Property pastehost() As String
+            Get
+                Return CType(Me("pastehost"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://api.imgur.com")>  _
+        Public ReadOnly Property imagehost() As String
+            Get
+                Return CType(Me("imagehost"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
