@@ -767,6 +767,8 @@ Partial Public Class Form1
             ' though the drawing is not saved.
             My.Settings.Colour_Primary = Primary_Colour.BackColor
             My.Settings.Colour_Secondary = Secondary_Colour.BackColor
+            ' Environment.Exit disposes no form: the tray icon, and a balloon it may still show, go first.
+            NotifyIcon1.Dispose()
             ' Save has to come before the next line. Environment.Exit ends the process at once, so
             ' no later shutdown step gets a chance to write settings.
             My.Settings.Save()

@@ -43,6 +43,8 @@ Partial Class Form1
         Me.Label2 = New System.Windows.Forms.Label()
         Me.Divider3 = New System.Windows.Forms.Panel()
         Me.NotifyIcon1 = New System.Windows.Forms.NotifyIcon(Me.components)
+        'Mono's NotifyIcon doesn't join the container it is given: without this it outlives the form, and so does a balloon it shows.
+        Me.components.Add(Me.NotifyIcon1)
         Me.Panel2903 = New System.Windows.Forms.Panel()
         Me.Panel2905 = New System.Windows.Forms.Panel()
         Me.Button24 = New System.Windows.Forms.Button()

@@ -15,4 +15,22 @@ Public Class StartTests
                    Assert.Equal(Color.Red, main.CuC3.BackColor)
                End Sub)
     End Sub
+
+    <Fact>
+    Public Sub UntouchedSlotsAndThemeSurviveSaveAndReload()
+        ' New instances read user.config afresh, as the next start does.
+        Dim settings As New Global.Pixel_Art_9.My.MySettings()
+        Dim before = settings.CuC1, untouched = settings.CuC2, theme = settings.theme
+        Try
+            settings.CuC1 = Color.Magenta
+            settings.Save()
+            Dim saved As New Global.Pixel_Art_9.My.MySettings()
+            Assert.Equal(Color.Magenta, saved.CuC1)
+            Assert.Equal(untouched, saved.CuC2)
+            Assert.Equal(theme, saved.theme)
+        Finally
+            settings.CuC1 = before
+            settings.Save()
+        End Try
+    End Sub
 End Class
