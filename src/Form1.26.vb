@@ -9,6 +9,11 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
+    ''' Writes and reads a project file's colours as My.Settings does.
+    ''' </summary>
+    Private Shared ReadOnly ColourText As ComponentModel.TypeConverter = ComponentModel.TypeDescriptor.GetConverter(GetType(Color))
+
+    ''' <summary>
     ''' The cells of a grid in the order of their numbers, the order of a project file.
     ''' </summary>
     Private Function GridCells(grid As Panel) As List(Of Control)
@@ -24,7 +29,7 @@ Partial Public Class Form1
             Dim grid = {GridPanel400, GridPanel900, GridPanel1600}.First(Function(g) g.Visible)
             Dim lines As New List(Of String) From {grid.Controls.Count.ToString}
             For Each cell In GridCells(grid)
-                lines.Add(ComponentModel.TypeDescriptor.GetConverter(GetType(Color)).ConvertToInvariantString(cell.BackColor))
+                lines.Add(ColourText.ConvertToInvariantString(cell.BackColor))
             Next
             IO.File.WriteAllLines(SaveFileDialog1.FileName, lines)
             Me.Text = IO.Path.GetFileName(SaveFileDialog1.FileName) & " - Pixel Art"
@@ -47,7 +52,7 @@ Partial Public Class Form1
         Dim cells = GridCells({GridPanel400, GridPanel900, GridPanel1600}(size))
         Dim colours As New List(Of Color)
         For Each line In lines.Skip(1)
-            colours.Add(CType(ComponentModel.TypeDescriptor.GetConverter(GetType(Color)).ConvertFromInvariantString(line), Color))
+            colours.Add(CType(ColourText.ConvertFromInvariantString(line), Color))
         Next
         If colours.Count <> cells.Count Then Err.Raise(5)
         ' Form9's timer would otherwise call this again every second.
