@@ -17,7 +17,25 @@ Partial Public Class Form3
     End Sub
 
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
-        SaveCapture(Me, PictureBox1, SaveFileDialog1, Timer1)
+        ' Any error jumps to the end, leaving the form open and Timer1 running.
+        On Error GoTo enddime
+        Dim s As New ScreenShot.ScreenCapture
+        Dim m As Image
+        Dim fmt As System.Drawing.Imaging.ImageFormat
+        ' The capture is taken before the save dialog opens, so the dialog is not in the image.
+        m = s.CaptureWindow(Me.Handle)
+        PictureBox1.BackgroundImage = m
+        PictureBox1.BringToFront()
+        fmt = System.Drawing.Imaging.ImageFormat.Png
+        SaveFileDialog1.ShowDialog()
+        PictureBox1.BackgroundImage.Save(SaveFileDialog1.FileName, fmt)
+        If My.Settings.cloudupload = True Then
+            My.Settings.picturelocation = SaveFileDialog1.FileName
+        End If
+        Timer1.Enabled = False
+        Me.Close()
+        Exit Sub
+enddime:
     End Sub
 
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
