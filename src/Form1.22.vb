@@ -26,6 +26,8 @@ Partial Public Class Form1
             Dim currentversion As String
             retrieveparesponse = reader1.ReadToEnd
             currentversion = reader1.ReadToEnd
+            reader1.Close()
+            responsepa.Close()
             ' The version is the text after the first "<pa>" up to the next "<". For "<pa>2.1
             ' beta</pa>", currentversion becomes "2.1 beta" and the line below gives "2.1" for the
             ' balloon text.
@@ -40,6 +42,8 @@ Partial Public Class Form1
                 Dim dataStream1 As IO.Stream = response1.GetResponseStream
                 Dim reader2 As New IO.StreamReader(dataStream1)
                 Dim responseFromServer1 As String = reader2.ReadToEnd()
+                reader2.Close()
+                response1.Close()
                 ' The download link is the text between the first "#" and the next "*".
                 Me.papublink = Split(responseFromServer1, "#")(1).Split("*")(0)
                 NotifyIcon1.BalloonTipTitle = "Update Available"
@@ -59,6 +63,8 @@ Partial Public Class Form1
             Dim dataStream As IO.Stream = response.GetResponseStream
             Dim reader As New IO.StreamReader(dataStream)
             Dim responseFromServer As String = reader.ReadToEnd()
+            reader.Close()
+            response.Close()
             ' The help address is the text between the first "<url>" and the next "<".
             Me.HelpURL = Split(responseFromServer, "<url>")(1).Split("<")(0)
         End If
@@ -84,7 +90,7 @@ hp:
         On Error GoTo display
         ServicePointManager.SecurityProtocol = ServicePointManager.SecurityProtocol Or SecurityProtocolType.Tls12
 ' Any slot containing ">" jumps back here to draw a new number and download the list again. This
-' repeats until a slot without ">" is drawn.
+' repeats until a slot without ">" is drawn, or stops when every slot contains ">".
 still:
 
         Dim AdvertisementNumber As Integer
@@ -96,6 +102,8 @@ still:
         Dim dataStream As IO.Stream = response.GetResponseStream
         Dim reader As New IO.StreamReader(dataStream)
         Dim responseFromServer As String = reader.ReadToEnd()
+        reader.Close()
+        response.Close()
         ' The list holds ten entries, each opened by one of ! @ # $ % ^ & * ( ) and closed by the
         ' next, with "~" ending the last. A missing marker throws and shows the error box.
         Dim red As String = Split(responseFromServer, "!")(1).Split("@")(0)
@@ -108,6 +116,7 @@ still:
         Dim aqua As String = Split(responseFromServer, "*")(1).Split("(")(0)
         Dim fuscia As String = Split(responseFromServer, "(")(1).Split(")")(0)
         Dim black As String = Split(responseFromServer, ")")(1).Split("~")(0)
+        If red.Contains(">") AndAlso yellow.Contains(">") AndAlso blue.Contains(">") AndAlso orange.Contains(">") AndAlso purple.Contains(">") AndAlso navyblue.Contains(">") AndAlso darkred.Contains(">") AndAlso aqua.Contains(">") AndAlso fuscia.Contains(">") AndAlso black.Contains(">") Then Exit Sub
 
         ' Each number maps to the marker that opens its slot. The chain below branches on Label4,
         ' not on the number.

@@ -47,6 +47,10 @@ Public Class OnlineTests
                        Dim main = Start()
                        Ui.PumpUntil(Function() main.SAS_Image.ImageLocation IsNot Nothing)
                        Assert.Equal(good, main.SAS_Image.ImageLocation)
+                       ' With every entry bracketed there is none to show: the draw stops and the advert stays.
+                       Ui.Paste("NNahf7zc", Ui.Adverts(Enumerable.Repeat(Ui.Hosts.Address & "/x>y.png", 10)))
+                       Assert.True(Task.Run(AddressOf main.SynergyAdvertisingSystem).Wait(TimeSpan.FromSeconds(20)), "the advert draw never ends")
+                       Assert.Equal(good, main.SAS_Image.ImageLocation)
                    Finally
                        Ui.Paste("NNahf7zc", Ui.Adverts(Enumerable.Repeat(Ui.Hosts.Address & "/advert.png", 10)))
                    End Try
