@@ -36,6 +36,8 @@ Public Class Form10
         Dim responseStream As System.IO.Stream = response.GetResponseStream()
         Dim responseReader As New System.IO.StreamReader(responseStream)
         Dim returnresult As String = responseReader.ReadToEnd()
+        responseReader.Close()
+        response.Close()
         ' The reply is parsed as text: the part after the tag, up to the next '<'. A missing tag
         ' makes index 1 throw.
         Dim SplitOnce As String = Split(returnresult, "<original>", -1)(1)
@@ -75,8 +77,12 @@ Err:
     End Sub
 
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
-        Form5.Show()
-        TWValue = TextBox1.Text
-        Form5.WebBrowser1.Navigate("http://twitter.com/share?url=" & TWValue & "&text=Created%20using%20Pixel%20Art%20by%20@ExampleStudio")
+        If TextBox1.Text = Nothing Then
+            MsgBox("Please upload an image first.", MsgBoxStyle.Information, "No Image Uploaded")
+        Else
+            Form5.Show()
+            TWValue = TextBox1.Text
+            Form5.WebBrowser1.Navigate("http://twitter.com/share?url=" & TWValue & "&text=Created%20using%20Pixel%20Art%20by%20@ExampleStudio")
+        End If
     End Sub
 End Class

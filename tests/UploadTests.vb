@@ -61,10 +61,15 @@ Public Class UploadTests
     End Sub
 
     <Fact>
-    Public Sub TwitterOpensTheShareWindowOnItsAddress()
+    Public Sub TwitterNeedsALinkAndThenOpensTheShareWindowOnItsAddress()
         Ui.Run(Sub()
                    Dim window = Global.Pixel_Art_9.My.MyProject.Forms.Form10
                    window.Show()
+                   window.TextBox1.Text = ""
+                   Dim shown As New List(Of String)
+                   Ui.Answering(Sub() window.Button5.PerformClick(), Ui.Reply(DialogResult.OK, shown))
+                   Assert.Equal("Please upload an image first.", shown.Single())
+                   Assert.False(Application.OpenForms.OfType(Of Form5)().Any())
                    window.TextBox1.Text = "http://example.test/abc.png"
                    window.Button5.PerformClick()
                    Application.OpenForms.OfType(Of Form5)().Single().Close()
