@@ -33,7 +33,8 @@ Public Class MyPanel1     ' A modified version of "Panel" control
     Public Overridable Sub MyPanel_Paint(ByVal sender As Object, _
                                          ByVal e As PaintEventArgs) Handles Me.Paint
         ' Paint Event Handler
-        e.Graphics.DrawRectangle(New Pen(Me.bColor, Me.bWidth), _
-                                 Me.ClientRectangle)
+        Using p As New Pen(Me.bColor, Me.bWidth)
+            e.Graphics.DrawRectangle(p, Me.ClientRectangle)
+        End Using
     End Sub
 End Class
