@@ -18,8 +18,9 @@ Partial Public Class Form13
     End Sub
 
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
-        ' Any error jumps to the end, leaving the form open and Timer1 running.
+        ' Any error jumps to the end, leaving the form open with Timer1 stopped.
         On Error GoTo enddime
+        Timer1.Enabled = False
         Dim s As New ScreenShot.ScreenCapture
         Dim m As Image
         Dim fmt As System.Drawing.Imaging.ImageFormat
