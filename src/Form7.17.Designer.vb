@@ -1,4 +1,0 @@
-Partial Class Form7
-    Inherits System.Windows.Forms.Form
-
-End Class
