@@ -24,7 +24,7 @@ Partial Public Class Form1
     Friend WithEvents CuC2 As System.Windows.Forms.Button
     Friend WithEvents CuC1 As System.Windows.Forms.Button
 
-    Private Sub OvalShape24_Click(sender As Object, e As MouseEventArgs) Handles CuC6.MouseClick
+    Private Sub CuC6_MouseClick(sender As Object, e As MouseEventArgs) Handles CuC6.MouseClick
         ' Right clicks do nothing here; only other buttons pick the slot's colour.
         If e.Button = Windows.Forms.MouseButtons.Right Then
         Else
@@ -42,7 +42,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub OvalShape25_Click(sender As Object, e As MouseEventArgs) Handles CuC7.MouseClick
+    Private Sub CuC7_MouseClick(sender As Object, e As MouseEventArgs) Handles CuC7.MouseClick
         If e.Button = Windows.Forms.MouseButtons.Right Then
         Else
             If My.Settings.CuC7 = Color.White Then
@@ -53,7 +53,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub OvalShape26_Click(sender As Object, e As MouseEventArgs) Handles CuC8.MouseClick
+    Private Sub CuC8_MouseClick(sender As Object, e As MouseEventArgs) Handles CuC8.MouseClick
         If e.Button = Windows.Forms.MouseButtons.Right Then
         Else
             If My.Settings.CuC8 = Color.White Then
@@ -64,7 +64,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub OvalShape27_Click(sender As Object, e As MouseEventArgs) Handles CuC9.MouseClick
+    Private Sub CuC9_MouseClick(sender As Object, e As MouseEventArgs) Handles CuC9.MouseClick
         If e.Button = Windows.Forms.MouseButtons.Right Then
         Else
             If My.Settings.CuC9 = Color.White Then
@@ -75,7 +75,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub OvalShape28_Click(sender As Object, e As MouseEventArgs) Handles CuC10.MouseClick
+    Private Sub CuC10_MouseClick(sender As Object, e As MouseEventArgs) Handles CuC10.MouseClick
         If e.Button = Windows.Forms.MouseButtons.Right Then
         Else
             If My.Settings.CuC10 = Color.White Then
@@ -86,7 +86,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub OvalShape29_Click(sender As Object, e As MouseEventArgs) Handles CuC1.MouseClick
+    Private Sub CuC1_MouseClick(sender As Object, e As MouseEventArgs) Handles CuC1.MouseClick
         If e.Button = Windows.Forms.MouseButtons.Right Then
         Else
             ' This handler picks slot CuC1, even though the numbers in the names differ; the same
@@ -99,7 +99,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub OvalShape30_Click(sender As Object, e As MouseEventArgs) Handles CuC2.MouseClick
+    Private Sub CuC2_MouseClick(sender As Object, e As MouseEventArgs) Handles CuC2.MouseClick
         If e.Button = Windows.Forms.MouseButtons.Right Then
         Else
             If My.Settings.CuC2 = Color.White Then
@@ -110,7 +110,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub OvalShape1_Click(sender As Object, e As MouseEventArgs) Handles CuC3.MouseClick
+    Private Sub CuC3_MouseClick(sender As Object, e As MouseEventArgs) Handles CuC3.MouseClick
         If e.Button = Windows.Forms.MouseButtons.Right Then
         Else
             If My.Settings.CuC3 = Color.White Then
@@ -121,7 +121,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub OvalShape2_Click(sender As Object, e As MouseEventArgs) Handles CuC4.MouseClick
+    Private Sub CuC4_MouseClick(sender As Object, e As MouseEventArgs) Handles CuC4.MouseClick
         If e.Button = Windows.Forms.MouseButtons.Right Then
         Else
             If My.Settings.CuC4 = Color.White Then
@@ -132,7 +132,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub OvalShape31_Click(sender As Object, e As MouseEventArgs) Handles CuC5.MouseClick
+    Private Sub CuC5_MouseClick(sender As Object, e As MouseEventArgs) Handles CuC5.MouseClick
         If e.Button = Windows.Forms.MouseButtons.Right Then
         Else
             If My.Settings.CuC5 = Color.White Then
