@@ -25,7 +25,6 @@ Partial Public Class Form1
             Dim retrieveparesponse As String
             Dim currentversion As String
             retrieveparesponse = reader1.ReadToEnd
-            currentversion = reader1.ReadToEnd
             reader1.Close()
             responsepa.Close()
             ' The version is the text after the first "<pa>" up to the next "<". For "<pa>2.1
@@ -33,7 +32,7 @@ Partial Public Class Form1
             ' balloon text.
             currentversion = Split(retrieveparesponse, "<pa>")(1).Split("<")(0)
             retrieveparesponse = Split(retrieveparesponse, "<pa>")(1).Split(" ")(0)
-            Dim gpv As String = Application.ProductVersion.ToString
+            Dim gpv As String = Application.ProductVersion
             If currentversion.Contains(gpv) Then
                 My.Settings.updateavailable = "False"
             Else

@@ -41,14 +41,10 @@ Public Class Form10
         ' The reply is parsed as text: the part after the tag, up to the next '<'. A missing tag
         ' makes index 1 throw.
         Dim SplitOnce As String = Split(returnresult, "<original>", -1)(1)
-        Dim Split2Times As String = SplitOnce.Split("<")(0)
-        Dim URL As String = Split2Times
-        TextBox1.Text = URL
+        TextBox1.Text = SplitOnce.Split("<")(0)
         Dim SplitOnce2 As String = Split(returnresult, "<imgur_page>", -1)(1)
-        Dim Split2Times2 As String = SplitOnce2.Split("<")(0)
-        Dim URL2 As String = Split2Times2
         ' This overwrites the direct image link, so the text box ends up holding the page link.
-        TextBox1.Text = URL2
+        TextBox1.Text = SplitOnce2.Split("<")(0)
         Return returnresult
 Err:
         MsgBox("An error has occured (Error Code MZE-7).", MsgBoxStyle.Critical, "An Error Has Occured")
