@@ -34,7 +34,6 @@ Partial Public Class Form13
         If My.Settings.cloudupload = True Then
             My.Settings.picturelocation = SaveFileDialog1.FileName
         End If
-        Timer1.Enabled = False
         Me.Close()
         Exit Sub
 enddime:

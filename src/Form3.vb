@@ -33,7 +33,6 @@ Partial Public Class Form3
         If My.Settings.cloudupload = True Then
             My.Settings.picturelocation = SaveFileDialog1.FileName
         End If
-        Timer1.Enabled = False
         Me.Close()
         Exit Sub
 enddime:
