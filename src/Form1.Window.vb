@@ -754,14 +754,13 @@ Partial Public Class Form1
         Dim result = MessageBox.Show("Do you want to save your work before closing?", "Pixel Art", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Exclamation)
         If result = DialogResult.Yes Then
             ' On Yes, the primary and secondary swatch colours are copied into settings before
-            ' Form3 is shown. This branch calls neither My.Settings.Save nor sets e.Cancel, so the
-            ' close goes on once Form3 has been shown.
+            ' the shown grid's save window is shown. This branch calls neither My.Settings.Save nor
+            ' sets e.Cancel, so the close goes on once that window has been shown.
             My.Settings.Colour_Primary = Primary_Colour.BackColor
             My.Settings.Colour_Secondary = Secondary_Colour.BackColor
-            ' Form3 is shown modelessly through its default instance, so this handler returns at
-            ' once and does not wait for Form3.
-            Form3.Show()
-            Form3.BringToFront()
+            ' SaveImage shows the window modelessly through its default instance, so this handler
+            ' returns at once and does not wait for it.
+            SaveImage()
         ElseIf result = DialogResult.No Then
             ' On No, the swatch colours are still stored, so the next start restores them even
             ' though the drawing is not saved.

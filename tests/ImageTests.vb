@@ -86,6 +86,19 @@ Public Class ImageTests
                    Using picture As New Bitmap(file)
                        Assert.Equal(Color.Green.ToArgb(), picture.GetPixel(middle1.X, middle1.Y).ToArgb())
                    End Using
+                   ' On the medium grid, Yes saves that grid, not the hidden small one.
+                   main = Ui.MainForm()
+                   Ui.Raise(main.PictureBox12, "OnClick")
+                   Dim topLeft = Corners(main.GridPanel900)(0)
+                   topLeft.BackColor = Color.Green
+                   file = NewPicturePath()
+                   Ui.Answering(Sub()
+                                    main.Close()
+                                    Ui.PumpUntil(Function() IO.File.Exists(file) AndAlso Not Application.OpenForms.OfType(Of Form7).Any())
+                                End Sub, Ui.Reply(DialogResult.Yes), Ui.FileAnswer(file))
+                   Using picture As New Bitmap(file)
+                       Assert.Equal(Color.Green.ToArgb(), picture.GetPixel(Middle(topLeft).X, Middle(topLeft).Y).ToArgb())
+                   End Using
                End Sub)
     End Sub
 End Class
