@@ -8,11 +8,16 @@ Public Class ImageTests
 
     ''' <summary>Saves the shown grid as a picture through the toolbar, answering the save dialog.</summary>
     Private Shared Function SaveImage(main As Form1) As Bitmap
+        Return SavedPicture(Sub() Ui.Raise(main.PictureBox20, "OnClick"))
+    End Function
+
+    ''' <summary>The picture that the save step writes, answering its boxes and then the save dialog.</summary>
+    Private Shared Function SavedPicture(save As Action, ParamArray answers As Action(Of Form)()) As Bitmap
         Dim file = NewPicturePath()
         Ui.Answering(Sub()
-                         Ui.Raise(main.PictureBox20, "OnClick")
+                         save()
                          Ui.PumpUntil(Function() IO.File.Exists(file) AndAlso Not Application.OpenForms.OfType(Of Form).Any(Function(f) TypeOf f Is Form3 OrElse TypeOf f Is Form7 OrElse TypeOf f Is Form13))
-                     End Sub, Ui.FileAnswer(file))
+                     End Sub, answers.Concat({Ui.FileAnswer(file)}).ToArray())
         Using stream As New MemoryStream(IO.File.ReadAllBytes(file))
             Return New Bitmap(stream)
         End Using
@@ -77,13 +82,8 @@ Public Class ImageTests
                    main.savegrid = ""
                    main.Panel1.BackColor = Color.Green
                    Dim middle1 = Middle(main.Panel1)
-                   Dim file = NewPicturePath()
-                   Ui.Answering(Sub()
-                                    main.Close()
-                                    Ui.PumpUntil(Function() IO.File.Exists(file) AndAlso Not Application.OpenForms.OfType(Of Form3).Any())
-                                End Sub, Ui.Reply(DialogResult.Yes), Ui.FileAnswer(file))
-                   Assert.True(main.IsDisposed)
-                   Using picture As New Bitmap(file)
+                   Using picture = SavedPicture(Sub() main.Close(), Ui.Reply(DialogResult.Yes))
+                       Assert.True(main.IsDisposed)
                        Assert.Equal(Color.Green.ToArgb(), picture.GetPixel(middle1.X, middle1.Y).ToArgb())
                    End Using
                    ' On the medium grid, Yes saves that grid, not the hidden small one.
@@ -91,12 +91,7 @@ Public Class ImageTests
                    Ui.Raise(main.PictureBox12, "OnClick")
                    Dim topLeft = Corners(main.GridPanel900)(0)
                    topLeft.BackColor = Color.Green
-                   file = NewPicturePath()
-                   Ui.Answering(Sub()
-                                    main.Close()
-                                    Ui.PumpUntil(Function() IO.File.Exists(file) AndAlso Not Application.OpenForms.OfType(Of Form7).Any())
-                                End Sub, Ui.Reply(DialogResult.Yes), Ui.FileAnswer(file))
-                   Using picture As New Bitmap(file)
+                   Using picture = SavedPicture(Sub() main.Close(), Ui.Reply(DialogResult.Yes))
                        Assert.Equal(Color.Green.ToArgb(), picture.GetPixel(Middle(topLeft).X, Middle(topLeft).Y).ToArgb())
                    End Using
                End Sub)
